@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HauptseiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeineFreundeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NachrichtenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GruppenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BenachrichtigungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents HauptseiteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerbindeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntdeckeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GAGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrendingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IMDbToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoviesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VideosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommunityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WikipediaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HauptseiteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlleArtikelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZufälligeSeiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThemenportaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeineSmartTagsVerfügbarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TabHinzufügenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabLöschenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class
