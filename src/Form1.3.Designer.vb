@@ -49,4 +49,42 @@ Partial Class Form1
     Friend WithEvents SeiteSpeichernToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeiteEinrichtenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SeiteneigenschaftenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrismToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MehrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents MainStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StartseiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DruckenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuellcodeAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebsiteUntersuchenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TeilenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EMailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwitterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LiquidIMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SiteAlsUnsicherMeldenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerlaufToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ladebalken As System.Windows.Forms.Panel
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ElnevioÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HiddenShortcutBar As System.Windows.Forms.MenuStrip
+    Friend WithEvents HiddenShortcutBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -358,14 +358,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Loading(ByVal sender As Object, ByVal e As WebKit.ProgressChangesEventArgs)
-        ' Only a value of exactly 1 hides the bar. Any other value sets the width as a share of
-        ' border.Width; with border.Width 800 and EstimatedProgress 50, the width is 800 * 0.5 =
-        ' 400.
+        ' EstimatedProgress runs from 0 to 1, and only a finished load (exactly 1) hides the bar.
+        ' Any other value sets the width as a share of border.Width; with border.Width 800 and
+        ' EstimatedProgress 0.5, the width is 800 * 0.5 = 400.
         If e.EstimatedProgress = 1 Then
             ladebalken.Visible = False
         Else
             ladebalken.Visible = True
-            ladebalken.Width = border.Width * (e.EstimatedProgress / 100)
+            ladebalken.Width = border.Width * e.EstimatedProgress
 
         End If
     End Sub

@@ -96,7 +96,7 @@ Partial Public Class Form1
         AddHandler b.DocumentCompleted, AddressOf browse_done
         AddHandler b.Navigating, AddressOf Busy
         AddHandler b.ProgressChanged, AddressOf Loading
-        AddHandler b.DangerousSiteDetected, AddressOf Sicherheitswarnung
+        AddHandler b.DangerousSiteDetected, AddressOf DangerousSite
         AddHandler b.PluginFailed, AddressOf Pluginfehler
         AddHandler b.PopupCreated, AddressOf PopUpErstellt
         AddHandler b.GeolocationPositionRequest, AddressOf Lokalisation

@@ -189,7 +189,7 @@ Partial Public Class Form1
 
         AddHandler BrowserFrame1.NewWindowRequest, AddressOf Me.WebBrowser_NewWindowRequest
         AddHandler BrowserFrame1.NewWindowCreated, AddressOf Me.WebBrowser_NewWindowOpened
-        AddHandler BrowserFrame1.DangerousSiteDetected, AddressOf Me.c
+        AddHandler BrowserFrame1.DangerousSiteDetected, AddressOf Me.DangerousSite
         AddHandler BrowserFrame1.PluginFailed, AddressOf Me.Pluginfehler
         AddHandler BrowserFrame1.PopupCreated, AddressOf Me.PopUpErstellt
         AddHandler BrowserFrame1.GeolocationPositionRequest, AddressOf Me.Lokalisation
@@ -244,19 +244,6 @@ Partial Public Class Form1
 
 
             End If
-        End If
-
-        'Argumentencheck
-        If My.Application.CommandLineArgs.Count > 0 Then
-            Dim CL As String = System.Environment.CommandLine
-            Dim Arr As Array
-            Dim URL As String
-            ' Splits on a closing quote followed by a space, so Arr(1) is everything after the
-            ' quoted program path. For "elnevio.exe" page.html, Arr(1) is page.html. If the
-            ' program path is not quoted, Split returns one element and Arr(1) throws.
-            Arr = Split(CL, Chr(34) & " ")
-            URL = Arr(1)
-            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(URL)
         End If
 
         ' Only the English case is handled here. Otherwise the German texts set in the designer
@@ -348,10 +335,20 @@ Partial Public Class Form1
 
         'Smartrestore
         If My.Settings.SmartSaveTrue = True Then
-            ' The last Navigate call made during Load decides which page this tab starts with.
+            ' The last Navigate call made during Load decides which page this tab starts with, so
+            ' an address given on the command line, navigated next, takes its place.
             CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(My.Settings.SmartSaveSaver)
         Else
             CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(My.Settings.homepage)
+        End If
+
+        'Argumentencheck
+        If My.Application.CommandLineArgs.Count > 0 Then
+            Dim URL As String
+            ' The first argument is the address. My.Application has split the command line, so
+            ' the program path may stand quoted (Windows) or unquoted (Mono) before it.
+            URL = My.Application.CommandLineArgs(0)
+            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(URL)
         End If
 
         ' i = 1 means this is the only tab, so both remove-tab items start disabled.

@@ -183,7 +183,7 @@ Partial Public Class Form1
         AddHandler browse.NewWindowCreated, AddressOf Me.WebBrowser_NewWindowOpened
         AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.Navigating, AddressOf Me.Busy
-        AddHandler browse.DangerousSiteDetected, AddressOf d
+        AddHandler browse.DangerousSiteDetected, AddressOf DangerousSite
         AddHandler browse.PluginFailed, AddressOf Me.Pluginfehler
         AddHandler browse.PopupCreated, AddressOf Me.PopUpErstellt
         AddHandler browse.GeolocationPositionRequest, AddressOf Me.Lokalisation
@@ -309,7 +309,7 @@ Partial Public Class Form1
         AddHandler browse.NewWindowCreated, AddressOf WebBrowser_NewWindowOpened
         AddHandler browse.DocumentCompleted, AddressOf browse_done
         AddHandler browse.Navigating, AddressOf Busy
-        AddHandler browse.DangerousSiteDetected, AddressOf f
+        AddHandler browse.DangerousSiteDetected, AddressOf DangerousSite
         AddHandler browse.PluginFailed, AddressOf Pluginfehler
         AddHandler browse.PopupCreated, AddressOf PopUpErstellt
         AddHandler browse.GeolocationPositionRequest, AddressOf Lokalisation

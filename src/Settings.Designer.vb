@@ -1,6 +1,55 @@
 Partial Class Settings
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PanSet = New System.Windows.Forms.Panel()
+        Me.PanAbout = New System.Windows.Forms.Panel()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.PictureBox1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(600, 40)
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New System.Drawing.Point(56, 0)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(40, 4)
+        '
+        'PanSet
+        '
+        Me.PanSet.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanSet.Name = "PanSet"
+        Me.PanSet.Visible = False
+        '
+        'PanAbout
+        '
+        Me.PanAbout.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanAbout.Name = "PanAbout"
+        Me.PanAbout.Visible = False
+        '
+        'Settings
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 450)
+        Me.Controls.Add(Me.PanAbout)
+        Me.Controls.Add(Me.PanSet)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "Settings"
+        Me.Text = "Einstellungen"
+        Me.Panel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

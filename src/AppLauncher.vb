@@ -1,0 +1,3 @@
+Public Class AppLauncher
+
+End Class

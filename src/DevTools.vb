@@ -1,0 +1,3 @@
+Public Class DevTools
+
+End Class

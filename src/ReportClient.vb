@@ -1,0 +1,3 @@
+Public Class ReportClient
+
+End Class

@@ -1,0 +1,3 @@
+Public Class doge
+
+End Class

@@ -1,0 +1,118 @@
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+Imports WebKit
+
+''' <summary>
+''' Starts elnevio as its own start does, with the stand-in server behind the proxy setting, and
+''' lets the message loop run until what a test waits for has happened.
+''' </summary>
+Public MustInherit Class Browser
+    Implements IDisposable
+
+    Protected Shared ReadOnly Pages As String = Path.Combine(Path.GetTempPath(), "elnevio-pages")
+    Protected Shared ReadOnly Port As Integer = StartServer()
+    Protected Shared ReadOnly Property Site As String = "http://127.0.0.1:" & Port & "/"
+
+    Private Shared Function StartServer() As Integer
+        Directory.CreateDirectory(Pages)
+        File.WriteAllText(Path.Combine(Pages, "updatestring.txt"), "0.0.1")
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim free As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim serving As New Thread(Sub() Server.Server.Main({free.ToString(), Pages})) With {.IsBackground = True}
+        serving.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & free & "/", True)
+        Return free
+    End Function
+
+    Friend Shared ReadOnly Property Settings As elnevio.My.MySettings
+        Get
+            Return elnevio.My.MySettings.Default
+        End Get
+    End Property
+
+    Friend Shared ReadOnly Property Forms As elnevio.My.MyProject.MyForms
+        Get
+            Return elnevio.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>What the modal windows said that were closed, as a user would close them.</summary>
+    Protected ReadOnly Dialogs As New List(Of String)
+    Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 20, .Enabled = True}
+
+    Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
+        For Each modal As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            Dim message = modal.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dialogs.Add(If(message Is Nothing, modal.Text, CStr(message.GetValue(modal))))
+            modal.Close()
+        Next
+    End Sub
+
+    Public Sub New()
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Settings.Reset()
+        Settings.StartUpChecker = False
+        Settings.SmartSaveTrue = False
+        Settings.AudioChecker = False
+        Settings.X = 1000
+        Settings.Y = 700
+        CommandLine()
+    End Sub
+
+    ''' <summary>The arguments the program is started with.</summary>
+    Protected Shared Sub CommandLine(ParamArray args As String())
+        GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(elnevio.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
+    End Sub
+
+    ''' <summary>Shows Form1 as the program's start does and waits until its first tab has loaded.</summary>
+    Protected Function Start() As elnevio.Form1
+        Dim main As elnevio.Form1 = Forms.Form1
+        main.Show()
+        WaitFor(Function() Not Tab(main).IsBusy AndAlso Tab(main).Url IsNot Nothing)
+        Return main
+    End Function
+
+    Protected Shared Function Tab(main As elnevio.Form1) As WebKitBrowser
+        Return CType(main.TabControl1.SelectedTab.Controls(0), WebKitBrowser)
+    End Function
+
+    Protected Shared Function Page(name As String, title As String) As String
+        File.WriteAllText(Path.Combine(Pages, name), "<html><head><title>" & title & "</title></head><body>" & title & "</body></html>")
+        Return Path.Combine(Pages, name)
+    End Function
+
+    ''' <summary>Types the text into the address box and presses Enter.</summary>
+    Protected Shared Sub Enter(main As elnevio.Form1, text As String)
+        main.ToolStripComboBox1.Text = text
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.ToolStripComboBox1.ComboBox, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Protected Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim until As Date = Date.Now.AddSeconds(10)
+        Do Until done()
+            Assert.True(Date.Now < until, "timed out")
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ''' <summary>Lets the message loop run for a while, for what must not happen.</summary>
+    Protected Shared Sub Settle()
+        Dim until As Date = Date.Now.AddMilliseconds(300)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Dispose()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+End Class

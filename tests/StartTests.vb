@@ -1,0 +1,72 @@
+Imports System.IO
+
+Public Class StartTests
+    Inherits Browser
+
+    <Fact>
+    Public Sub Start_shows_one_tab_with_the_speed_dial()
+        Dim main = Start()
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Neuer Tab")
+        Assert.Equal(1, main.TabControl1.TabCount)
+        Assert.Equal("about:blank", main.ToolStripComboBox1.Text)
+        Assert.Contains("about:fav9", Tab(main).DocumentText)
+        Assert.Equal("Neuer Tab - elnevio", main.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Start_with_an_address_opens_that_page()
+        CommandLine(Page("first.html", "Erste Seite"))
+        Dim main = Start()
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Erste Seite")
+        Assert.Equal(New Uri(Path.Combine(Pages, "first.html")).AbsoluteUri, main.ToolStripComboBox1.Text)
+    End Sub
+End Class
+
+Public Class FirstRunTests
+    Inherits Browser
+
+    <Fact>
+    Public Sub First_run_asks_name_and_language_then_pages_load()
+        Settings.StartUpChecker = True
+        Dim main = Forms.Form1
+        main.Show()
+        Settle()
+        Assert.True(Forms.startup.Visible)
+        Assert.Equal("Tab 1", main.TabControl1.SelectedTab.Text)
+        Forms.startup.TextBox1.Text = "Anna"
+        Forms.startup.ComboBox1.SelectedIndex = 1
+        Forms.startup.Button1.PerformClick()
+        Assert.False(Settings.StartUpChecker)
+        Assert.Equal("Anna", Settings.username)
+        Assert.True(Settings.IsEnglish)
+        Tab(main).Navigate(Page("after.html", "Danach"))
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Danach")
+    End Sub
+End Class
+
+Public Class UpdateTests
+    Inherits Browser
+
+    <Fact>
+    Public Sub A_newer_served_version_gives_a_notice()
+        File.WriteAllText(Path.Combine(Pages, "updatestring.txt"), "999.0")
+        Try
+            Dim main = Start()
+            WaitFor(Function() main.ToolStripButton8.Text = "1")
+            main.UpdateToolStripMenuItem.PerformClick()
+            Assert.Equal("Eine neuere Version ist verfügbar: 999.0", Forms.Form29.Label2.Text)
+        Finally
+            File.WriteAllText(Path.Combine(Pages, "updatestring.txt"), "0.0.1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub An_older_served_version_gives_none()
+        Dim main = Start()
+        Dim before As String = main.ToolStripButton8.Text
+        Settle()
+        Assert.Equal(before, main.ToolStripButton8.Text)
+        main.UpdateToolStripMenuItem.PerformClick()
+        Assert.Equal("elnevio ist auf dem neuesten Stand.", Forms.Form29.Label2.Text)
+    End Sub
+End Class
