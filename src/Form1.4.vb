@@ -25,6 +25,7 @@ Partial Public Class Form1
         browse.Name = "b1"
         browse.AllowDownloads = True
         browse.Dock = DockStyle.Fill
+        browse.ContextMenuStrip = ContextMenuStrip2
         ' These settings run before SelectTab below, so SelectedTab is still the tab that was
         ' selected when the request arrived, and Item(0) is that tab's browser.
         If My.Settings.cookie = True Then

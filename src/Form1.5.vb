@@ -64,7 +64,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub NeuerTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTabToolStripMenuItem.Click
+    Private Sub NeuerTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTabToolStripMenuItem.Click, NewTabToolStripMenuItem.Click
         ' ready is False for the whole setup of the new tab and True only after the settings,
         ' start page and titles are applied.
         ready = False
@@ -72,6 +72,7 @@ Partial Public Class Form1
         b.AllowDownloads = True
         b.Name = "b1"
         b.Dock = DockStyle.Fill
+        b.ContextMenuStrip = ContextMenuStrip2
         AddHandler b.DocumentCompleted, AddressOf browse_done
         TabControl1.TabPages.Add(CStr(i), "Tab " & (i + 1))
         ' SelectTab(i) finds the new page only while i equals the page count before the Add, so i
@@ -415,7 +416,7 @@ Partial Public Class Form1
     ''' untouched new tab leaves nothing to restore. Any other closed tab stores its address so it
     ''' can be reopened.
     ''' </summary>
-    Private Sub TabEntfernenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabEntfernenToolStripMenuItem.Click
+    Private Sub TabEntfernenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabEntfernenToolStripMenuItem.Click, CloseTabToolStripMenuItem.Click
         If i = 1 Then
             TabEntfernenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem.Enabled = False

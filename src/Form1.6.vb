@@ -120,7 +120,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click 'Zurück Button
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click, ZurückToolStripMenuItem.Click 'Zurück Button
         ' Checking CanGoBack first means GoBack only runs when there is history to return to.
         If CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).CanGoBack Then
 
@@ -129,7 +129,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click 'Vorwärts Button
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click, VorwärtsToolStripMenuItem.Click 'Vorwärts Button
         ' Checking CanGoForward first means GoForward only runs when there is a later page.
         If CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).CanGoForward Then
 
@@ -166,6 +166,7 @@ Partial Public Class Form1
         ' This name is overwritten further down with "elnevio".
         BrowserFrame1.Name = "b1"
         BrowserFrame1.Dock = DockStyle.Fill
+        BrowserFrame1.ContextMenuStrip = ContextMenuStrip2
 
         ' i is the index of the next tab. With i = 0, this adds page 0 titled "Tab 1", and i then
         ' becomes 1.

@@ -182,7 +182,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub StartseiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub StartseiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StartseiteToolStripMenuItem.Click, StartsekToolStripMenuItem.Click, HomepageToolStripMenuItem.Click
         DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(My.Settings.homepage)
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class Form1
     Private Sub SeiteSpeichernToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
     End Sub
 
-    Private Sub ÖffnenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
+    Private Sub ÖffnenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click, OpenToolStripMenuItem.Click
         ' Navigates only when the dialog returns OK; cancelling leaves the tab alone.
         Dim result As DialogResult = OpenFileDialog1.ShowDialog()
         If result = DialogResult.OK Then
@@ -292,7 +292,7 @@ Partial Public Class Form1
     Private Sub Paint_BucketMenuItem_Click(sender As System.Object, e As System.EventArgs)
     End Sub
 
-    Private Sub EMailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub EMailToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EMailToolStripMenuItem.Click, ToolStripMenuItem17.Click
     End Sub
 
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
@@ -303,7 +303,7 @@ Partial Public Class Form1
     ''' every later step. A failed favicon request leaves the back and forward buttons as they were
     ''' for the previous tab.
     ''' </summary>
-    Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Try
             Dim title As String
             title = DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).DocumentTitle

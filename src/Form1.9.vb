@@ -174,6 +174,7 @@ Partial Public Class Form1
         browse.Name = "b1"
         browse.AllowDownloads = True
         browse.Dock = DockStyle.Fill
+        browse.ContextMenuStrip = ContextMenuStrip2
         AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.DownloadBegin, AddressOf Me.DownloadBegin '' Download
@@ -269,7 +270,7 @@ Partial Public Class Form1
         ready = True
     End Sub
 
-    Private Sub TabLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabLöschenToolStripMenuItem.Click
+    Private Sub TabLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabLöschenToolStripMenuItem.Click, TabLöschenToolStripMenuItem1.Click
         'Tab löschen
         If i = 1 Then
             TabEntfernenToolStripMenuItem.Enabled = False
@@ -291,7 +292,7 @@ Partial Public Class Form1
     ''' This path leaves AllowDownloads at its default. It also does not move border or ToolStrip1,
     ''' load a start page or set titles. It sets changer instead of ready.
     ''' </summary>
-    Private Sub TabHinzufügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabHinzufügenToolStripMenuItem.Click
+    Private Sub TabHinzufügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabHinzufügenToolStripMenuItem.Click, TabHinzufügenToolStripMenuItem1.Click
         'neuer Tab
         changer = True
 
@@ -300,6 +301,7 @@ Partial Public Class Form1
         ' reached through Controls(0).
         browse.Name = "b1"
         browse.Dock = DockStyle.Fill
+        browse.ContextMenuStrip = ContextMenuStrip2
         AddHandler browse.DocumentCompleted, AddressOf browse_done
         AddHandler browse.DocumentCompleted, AddressOf browse_done
         AddHandler browse.DownloadBegin, AddressOf DownloadBegin
@@ -366,7 +368,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The settings form opens with PanSet shown and its title set to the current language.
     ''' </summary>
-    Private Sub MehrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MehrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrToolStripMenuItem.Click, ToolStripMenuItem21.Click, USERToolStripMenuItem.Click
         Settings.Show()
         Settings.PanSet.Visible = True
         If My.Settings.IsEnglish = True Then
@@ -401,7 +403,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub AddOnsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOnsToolStripMenuItem1.Click
+    Private Sub AddOnsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOnsToolStripMenuItem1.Click, StoreToolStripMenuItem.Click
         AppLauncher.Show()
     End Sub
 
@@ -469,27 +471,27 @@ Partial Public Class Form1
     Private Sub TwitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterToolStripMenuItem.Click
     End Sub
 
-    Private Sub SeiteEinrichtenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteEinrichtenToolStripMenuItem1.Click
+    Private Sub SeiteEinrichtenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteEinrichtenToolStripMenuItem1.Click, ToolStripMenuItem11.Click
         CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).ShowPageSetupDialog()
     End Sub
 
-    Private Sub SeiteneigenschaftenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteneigenschaftenToolStripMenuItem1.Click
+    Private Sub SeiteneigenschaftenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteneigenschaftenToolStripMenuItem1.Click, ToolStripMenuItem12.Click
         CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).ShowPageSetupDialog()
     End Sub
 
-    Private Sub DruckenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DruckenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem1.Click, ToolStripMenuItem13.Click, PrintPageToolStripMenuItem.Click
         CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).ShowPrintPreviewDialog()
 
 
     End Sub
 
-    Private Sub SeiteSpeichernToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteSpeichernToolStripMenuItem1.Click
+    Private Sub SeiteSpeichernToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeiteSpeichernToolStripMenuItem1.Click, ToolStripMenuItem15.Click, SavePageToolStripMenuItem.Click
         CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).ShowSaveAsDialog()
 
 
     End Sub
 
-    Private Sub TwitterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TwitterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterToolStripMenuItem1.Click, ToolStripMenuItem18.Click
 
     End Sub
 
@@ -500,7 +502,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The report form receives the address box text, not the tab's URL.
     ''' </summary>
-    Private Sub SiteAlsUnsicherMeldenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SiteAlsUnsicherMeldenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiteAlsUnsicherMeldenToolStripMenuItem.Click, ToolStripMenuItem20.Click
         ReportClient.Show()
         ReportClient.Label4.Text = ToolStripComboBox1.Text
     End Sub
@@ -509,7 +511,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LiquidIMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LiquidIMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LiquidIMToolStripMenuItem.Click, ToolStripMenuItem19.Click
 
     End Sub
 
@@ -535,7 +537,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub QuellcodeAnzeigenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuellcodeAnzeigenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuellcodeAnzeigenToolStripMenuItem.Click, ToolStripMenuItem14.Click
         Quellcode.Show()
     End Sub
 
@@ -610,7 +612,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub VollbildmodusToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VollbildmodusToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VollbildmodusToolStripMenuItem.CheckedChanged
         If VollbildmodusToolStripMenuItem.Checked = True Then
             ' The window goes back to Normal before the border is removed, so the following
             ' maximize applies to the borderless window and it fills the screen.

@@ -174,4 +174,138 @@ Partial Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The "Mehr..." button opens the main menu under itself.
+    ''' </summary>
+    Private Sub ToolStripButton5_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        MainStrip.Show(ToolStrip1, New Point(ToolStripButton5.Bounds.Left, ToolStripButton5.Bounds.Bottom))
+    End Sub
+
+    Private Sub AktualisierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AktualisierenToolStripMenuItem.Click
+        CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Reload()
+    End Sub
+
+    Private Sub ToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem22.Click, SearchOnPageToolStripMenuItem.Click
+        searchpan.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens a new tab on the address of the tab closed last.
+    ''' </summary>
+    Private Sub TabWiederherstellenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabWiederherstellenToolStripMenuItem.Click, RestoreTabToolStripMenuItem.Click
+        NeuerTabToolStripMenuItem_Click(sender, e)
+        CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(lasttab)
+    End Sub
+
+    Private Sub FocusBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FocusBarToolStripMenuItem.Click
+        ToolStripComboBox1.Focus()
+        ToolStripComboBox1.SelectAll()
+    End Sub
+
+    Private Sub InspectPageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InspectPageToolStripMenuItem.Click, WebsiteUntersuchenToolStripMenuItem.Click
+        DevTools.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The history page of the Settings window.
+    ''' </summary>
+    Private Sub ShowHistoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHistoreToolStripMenuItem.Click, VerlaufToolStripMenuItem.Click
+        Settings.Show()
+        If My.Settings.IsEnglish = True Then
+            Settings.Text = "History"
+        Else
+            Settings.Text = "Verlauf"
+        End If
+        Settings.PanHistory.Visible = True
+        Settings.PictureBox1.Location = New Point(190, 0)
+    End Sub
+
+    Private Sub DownloadsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadsToolStripMenuItem.Click, ShowDownloadsToolStripMenuItem.Click
+        Process.Start(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads"))
+    End Sub
+
+    ''' <summary>
+    ''' The items of the site toolbars open that page of their site in the selected tab.
+    ''' </summary>
+    Private Sub SitePage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HauptseiteToolStripMenuItem.Click, BenachrichtigungenToolStripMenuItem.Click, MeineFreundeToolStripMenuItem.Click, NachrichtenToolStripMenuItem.Click, GruppenToolStripMenuItem.Click, HauptseiteToolStripMenuItem1.Click, VerbindeToolStripMenuItem.Click, EntdeckeToolStripMenuItem.Click, HotToolStripMenuItem.Click, TrendingToolStripMenuItem.Click, VoteToolStripMenuItem.Click, MoviesToolStripMenuItem.Click, TVToolStripMenuItem.Click, NewsToolStripMenuItem.Click, VideosToolStripMenuItem.Click, CommunityToolStripMenuItem.Click, HauptseiteToolStripMenuItem2.Click, ThemenportaleToolStripMenuItem.Click, AlleArtikelToolStripMenuItem.Click, ZufälligeSeiteToolStripMenuItem.Click, ToolStripMenuItem23.Click
+        Dim pages As New Dictionary(Of Object, String) From {
+            {HauptseiteToolStripMenuItem, "http://www.facebook.com/"},
+            {BenachrichtigungenToolStripMenuItem, "http://www.facebook.com/notifications"},
+            {MeineFreundeToolStripMenuItem, "http://www.facebook.com/friends"},
+            {NachrichtenToolStripMenuItem, "http://www.facebook.com/messages"},
+            {GruppenToolStripMenuItem, "http://www.facebook.com/groups"},
+            {HauptseiteToolStripMenuItem1, "http://twitter.com/"},
+            {VerbindeToolStripMenuItem, "http://twitter.com/i/connect"},
+            {EntdeckeToolStripMenuItem, "http://twitter.com/i/discover"},
+            {HotToolStripMenuItem, "http://9gag.com/hot"},
+            {TrendingToolStripMenuItem, "http://9gag.com/trending"},
+            {VoteToolStripMenuItem, "http://9gag.com/vote"},
+            {MoviesToolStripMenuItem, "http://www.imdb.com/movies-in-theaters/"},
+            {TVToolStripMenuItem, "http://www.imdb.com/tv/"},
+            {NewsToolStripMenuItem, "http://www.imdb.com/news/"},
+            {VideosToolStripMenuItem, "http://www.imdb.com/features/video/"},
+            {CommunityToolStripMenuItem, "http://www.imdb.com/czone/"},
+            {HauptseiteToolStripMenuItem2, "http://de.wikipedia.org/wiki/Wikipedia:Hauptseite"},
+            {ThemenportaleToolStripMenuItem, "http://de.wikipedia.org/wiki/Portal:Wikipedia_nach_Themen"},
+            {AlleArtikelToolStripMenuItem, "http://de.wikipedia.org/wiki/Spezial:Alle_Seiten"},
+            {ZufälligeSeiteToolStripMenuItem, "http://de.wikipedia.org/wiki/Spezial:Zuf%C3%A4llige_Seite"},
+            {ToolStripMenuItem23, "http://www.youtube.com/"}}
+        CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(pages(sender))
+    End Sub
+
+    Private Sub SchnellzugriffeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchnellzugriffeToolStripMenuItem.Click
+        Favoriten.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the current address in the first empty speed-dial slot; with none free, the
+    ''' speed-dial window opens.
+    ''' </summary>
+    Private Sub ZuFavoritenHinzufügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZuFavoritenHinzufügenToolStripMenuItem.Click, AddBookmarkToolStripMenuItem.Click
+        For slot As Integer = 1 To 9
+            If CStr(My.Settings("L" & slot)) = "" Then
+                My.Settings("L" & slot) = ToolStripComboBox1.Text
+                My.Settings.Save()
+                Exit Sub
+            End If
+        Next
+        Favoriten.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Debug items "1" to "9" open their speed-dial slot; browse_done resolves about:fav1 to 9.
+    ''' </summary>
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click, ToolStripMenuItem6.Click, ToolStripMenuItem7.Click, ToolStripMenuItem8.Click, ToolStripMenuItem9.Click, ToolStripMenuItem10.Click
+        CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate("about:fav" & CType(sender, ToolStripMenuItem).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Ctrl+1 to Ctrl+9 open speed-dial slot 1 to 9.
+    ''' </summary>
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.Control AndAlso e.KeyCode >= Keys.D1 AndAlso e.KeyCode <= Keys.D9 Then
+            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate("about:fav" & (e.KeyCode - Keys.D0))
+        End If
+    End Sub
+
+    Private Sub IncognitoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncognitoToolStripMenuItem.Click
+        Dim window As New Form1()
+        window.Incognito = True
+        window.Show()
+    End Sub
+
+    Private Sub SperrenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SperrenToolStripMenuItem.Click
+        passpanel.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' A click into the address or search box removes its placeholder text.
+    ''' </summary>
+    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.Click, ToolStripComboBox2.Click
+        Dim box As ToolStripComboBox = CType(sender, ToolStripComboBox)
+        If {"URL eingeben", "Type in the URL here...", "Suchen", "Search..."}.Contains(box.Text) Then
+            box.Text = ""
+        End If
+    End Sub
+
 End Class

@@ -90,6 +90,12 @@ Public MustInherit Class Browser
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.ToolStripComboBox1.ComboBox, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
+    ''' <summary>Navigates the selected tab and waits until the page with that title is shown.</summary>
+    Protected Shared Sub Visit(main As elnevio.Form1, address As String, title As String)
+        Tab(main).Navigate(address)
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = title AndAlso Not Tab(main).IsBusy)
+    End Sub
+
     Protected Shared Sub WaitFor(done As Func(Of Boolean))
         Dim until As Date = Date.Now.AddSeconds(10)
         Do Until done()

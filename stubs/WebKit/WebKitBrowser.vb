@@ -168,6 +168,11 @@ Namespace WebKit
             RaiseEvent DocumentCompleted(Me, New WebBrowserDocumentCompletedEventArgs(Url))
         End Sub
 
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then loader.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             TextRenderer.DrawText(e.Graphics, page, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
