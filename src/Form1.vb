@@ -144,7 +144,7 @@ Partial Class Form1
     ''' A page asks for the position: the location setting allows or refuses it, and a notice says
     ''' which.
     ''' </summary>
-    Private Sub Lokalisation(ByVal sender As Object, ByVal e As WebKit.GeolocationRequestEventArgs)
+    Private Sub Lokalisation(ByVal sender As Object, ByVal e As WebKit.GeolocationRequestEventArgs) Handles WebKitBrowser1.GeolocationPositionRequest
         e.Allow = My.Settings.location
         If My.Settings.location = True Then
             SlotNotice(My.Resources.LocationYes, My.Resources.LocationYesEng, "location")
@@ -306,6 +306,173 @@ Partial Class Form1
         If {"URL eingeben", "Type in the URL here...", "Suchen", "Search..."}.Contains(box.Text) Then
             box.Text = ""
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the notification panel: the list of notices, or "keine Benachrichtigungen" while no
+    ''' slot is used. Rollout then rolls it out.
+    ''' </summary>
+    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
+        Panel24.Visible = SlotUsed1
+        Panel25.Visible = Not SlotUsed1
+        ToolStripButton8.Image = My.Resources.nonot
+        Panel9.Height = 0
+        Panel9.Visible = True
+        Panel9.BringToFront()
+        Rollout.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Rolls the notification panel out to its designed height of 406 pixels, then stops.
+    ''' </summary>
+    Private Sub Rollout_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rollout.Tick
+        Panel9.Height = Math.Min(Panel9.Height + 40, 406)
+        If Panel9.Height = 406 Then
+            Rollout.Stop()
+        End If
+    End Sub
+
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click, Button16.Click
+        Panel9.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' A click on a notice acts on its kind: an update notice opens Form29, any other kind has
+    ''' nothing to open and closes the panel.
+    ''' </summary>
+    Private Sub NotiPlace1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotiPlace1.Click, NotiPlace2.Click, NotiPlace3.Click
+        Dim kind As String = If(sender Is NotiPlace1, SS1, If(sender Is NotiPlace2, SS2, SS3))
+        If kind = "update" Then
+            Form29.Show()
+        Else
+            Panel9.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The lock panel shows the password entry in place of its "click to unlock" picture.
+    ''' </summary>
+    Private Sub PictureBox28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
+        Label56.Visible = False
+        PictureBox28.Visible = False
+        Label58.Visible = True
+        TextBox4.Visible = True
+        PictureBox27.Visible = True
+        TextBox4.Focus()
+    End Sub
+
+    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
+        If Asc(e.KeyChar) = 13 Then
+            PictureBox27_Click(sender, e)
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The stored password unlocks and puts the entry back for the next lock; another text leaves
+    ''' the browser locked.
+    ''' </summary>
+    Private Sub PictureBox27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
+        If TextBox4.Text = My.Settings.userpass Then
+            passpanel.Visible = False
+            TextBox4.Text = ""
+            Label58.Visible = False
+            TextBox4.Visible = False
+            PictureBox27.Visible = False
+            Label56.Visible = True
+            PictureBox28.Visible = True
+        End If
+    End Sub
+
+    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
+        If Asc(e.KeyChar) = 13 Then
+            PictureBox14_Click(sender, e)
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Looks for the search bar's text in the text of the selected tab's page.
+    ''' </summary>
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
+        Dim found As Boolean = CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).DocumentText.Contains(TextBox3.Text)
+        If My.Settings.IsEnglish = True Then
+            Label35.Text = Chr(34) & TextBox3.Text & Chr(34) & If(found, " was found on the page.", " was not found on the page.")
+        Else
+            Label35.Text = Chr(34) & TextBox3.Text & Chr(34) & If(found, " wurde auf der Seite gefunden.", " wurde nicht auf der Seite gefunden.")
+        End If
+        Label35.Visible = True
+    End Sub
+
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+        searchpan.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Counts the egg timer's Label25 down by one, as Form1_Load does.
+    ''' </summary>
+    Private Sub Panel8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel8.Click, Label25.Click, ToolStripMenuItem26.Click
+        Label25.Text = Label25.Text - 1
+    End Sub
+
+    Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
+        Label25.Text = Label25.Text + 1
+    End Sub
+
+    ''' <summary>
+    ''' At 0 the egg timer turns on: Busy and browse_done then time each load in Panel13.
+    ''' </summary>
+    Private Sub Label25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.TextChanged
+        If Label25.Text = "0" Then
+            Eggtimer = True
+            Panel13.Visible = True
+            Panel8.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ticks every 10 ms while a page loads, so Label47 shows the milliseconds so far.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        counter += 1
+        Label47.Text = counter * 10
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Panel7.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Escape stops the selected tab's load, as ToolStripButton4 does while it is busy.
+    ''' </summary>
+    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        If Asc(e.KeyChar) = 27 AndAlso CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).IsBusy = True Then
+            ToolStripButton4_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the kept addresses and searches away from the UI thread, for RunWorkerCompleted.
+    ''' </summary>
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        e.Result = {My.Settings.VerlaufAgent.Cast(Of String)().ToArray(), My.Settings.suchagent.Cast(Of String)().ToArray()}
+    End Sub
+
+    ''' <summary>
+    ''' Puts the kept addresses and searches, once each, into the address and search boxes.
+    ''' </summary>
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        Dim kept As String()() = CType(e.Result, String()())
+        For Each address As String In kept(0).Distinct()
+            If Not ToolStripComboBox1.Items.Contains(address) Then
+                ToolStripComboBox1.Items.Add(address)
+            End If
+        Next
+        For Each query As String In kept(1).Distinct()
+            If Not ToolStripComboBox2.Items.Contains(query) Then
+                ToolStripComboBox2.Items.Add(query)
+            End If
+        Next
     End Sub
 
 End Class

@@ -96,6 +96,16 @@ Public MustInherit Class Browser
         WaitFor(Function() main.TabControl1.SelectedTab.Text = title AndAlso Not Tab(main).IsBusy)
     End Sub
 
+    ''' <summary>Presses a key on the control, as the keyboard does.</summary>
+    Protected Shared Sub Press(target As Control, key As Char)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyPressEventArgs(key)})
+    End Sub
+
+    ''' <summary>Clicks the control, as the mouse does.</summary>
+    Protected Shared Sub Click(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     Protected Shared Sub WaitFor(done As Func(Of Boolean))
         Dim until As Date = Date.Now.AddSeconds(10)
         Do Until done()

@@ -91,6 +91,8 @@ Public Class MenuTests
         Assert.Equal(FormBorderStyle.None, main.FormBorderStyle)
         Assert.True(main.Panel7.Visible)
         Assert.False(main.ToolStrip1.Visible)
+        main.Button15.PerformClick()
+        Assert.False(main.Panel7.Visible)
         main.VollbildmodusToolStripMenuItem.PerformClick()
         Assert.Equal(FormBorderStyle.Sizable, main.FormBorderStyle)
         Assert.True(main.ToolStrip1.Visible)

@@ -53,7 +53,9 @@ Public Class UpdateTests
         Try
             Dim main = Start()
             WaitFor(Function() main.ToolStripButton8.Text = "1")
-            main.UpdateToolStripMenuItem.PerformClick()
+            main.ToolStripButton8.PerformClick()
+            Click(main.NotiPlace1)
+            Assert.True(Forms.Form29.Visible)
             Assert.Equal("Eine neuere Version ist verfügbar: 999.0", Forms.Form29.Label2.Text)
         Finally
             File.WriteAllText(Path.Combine(Pages, "updatestring.txt"), "0.0.1")
