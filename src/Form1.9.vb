@@ -592,7 +592,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears the stored address and search history together with the items already in both boxes.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Friend Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         My.Settings.VerlaufAgent.Clear()
         My.Settings.suchagent.Clear()
         ToolStripComboBox1.Items.Clear()

@@ -107,4 +107,184 @@ Partial Public Class Settings
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The switches: a picture box beside its label shows greenswitch or redswitch for its
+    ''' setting; Button17, Button24 and Button27 show theirs as "An" or "Aus".
+    ''' </summary>
+    Private Function Switches() As Dictionary(Of Control, String)
+        Return New Dictionary(Of Control, String) From {
+            {PictureBox19, "AudioChecker"}, {PictureBox15, "smartbox"}, {PictureBox23, "UseSmartBrowse"},
+            {PictureBox30, "popupblocker"}, {PictureBox35, "location"}, {PictureBox37, "cookie"},
+            {PictureBox38, "actuallyjava"}, {PictureBox39, "useplugin"},
+            {Button17, "SmartSaveTrue"}, {Button24, "usecache"}, {Button27, "loadimages"}}
+    End Function
+
+    Private Sub ShowSwitches()
+        For Each switch As KeyValuePair(Of Control, String) In Switches()
+            Dim isOn As Boolean = CBool(My.Settings(switch.Value))
+            If TypeOf switch.Key Is PictureBox Then
+                CType(switch.Key, PictureBox).Image = If(isOn, My.Resources.greenswitch, My.Resources.redswitch)
+            ElseIf My.Settings.IsEnglish = True Then
+                switch.Key.Text = If(isOn, "On", "Off")
+            Else
+                switch.Key.Text = If(isOn, "An", "Aus")
+            End If
+        Next
+    End Sub
+
+    Private Sub Switch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox15.Click, PictureBox19.Click, PictureBox23.Click, PictureBox30.Click, PictureBox35.Click, PictureBox37.Click, PictureBox38.Click, PictureBox39.Click, Label49.Click, Button17.Click, Button24.Click, Button27.Click
+        Dim setting As String = Switches()(If(sender Is Label49, PictureBox23, CType(sender, Control)))
+        My.Settings(setting) = Not CBool(My.Settings(setting))
+        ShowSwitches()
+    End Sub
+
+    ''' <summary>
+    ''' One page at a time: the page that Form1 or the header shows hides the others.
+    ''' </summary>
+    Private Sub Page_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PanSet.VisibleChanged, PanAbout.VisibleChanged, PanHistory.VisibleChanged
+        If CType(sender, Panel).Visible = True Then
+            For Each page As Panel In {PanSet, PanAbout, PanHistory}
+                If page IsNot sender Then
+                    page.Visible = False
+                End If
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The header and the history button open a page, as Form1's items do.
+    ''' </summary>
+    Private Sub Label1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label1.Click, PictureBox2.Click, Button28.Click
+        If sender Is Label1 Then
+            PanSet.Visible = True
+            PictureBox1.Location = New Point(56, 0)
+            Text = If(My.Settings.IsEnglish, "Settings", "Einstellungen")
+        ElseIf sender Is PictureBox2 Then
+            PanAbout.Visible = True
+            PictureBox1.Location = New Point(324, 0)
+            Text = If(My.Settings.IsEnglish, "About", "Über")
+        Else
+            PanHistory.Visible = True
+            PictureBox1.Location = New Point(190, 0)
+            Text = If(My.Settings.IsEnglish, "History", "Verlauf")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The homepage becomes the page open in Form1 (Button18) or the speed dial (Button19).
+    ''' </summary>
+    Private Sub Button18_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button18.Click, Button19.Click
+        My.Settings.homepage = If(sender Is Button18, Form1.ToolStripComboBox1.Text, "about:blank")
+        Label45.Text = My.Settings.homepage
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button20.Click
+        Dim name As String = InputBox(If(My.Settings.IsEnglish, "Your name:", "Ihr Name:"), "elnevio", My.Settings.username)
+        If name <> "" Then
+            My.Settings.username = name
+            Label38.Text = name
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A password locks elnevio at its next start and with Sperren; Button22 removes it.
+    ''' </summary>
+    Private Sub Button21_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button21.Click
+        Dim password As String = InputBox(If(My.Settings.IsEnglish, "New password:", "Neues Passwort:"), "elnevio")
+        If password <> "" Then
+            My.Settings.userpass = password
+            My.Settings.haspass = True
+        End If
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button22.Click
+        My.Settings.userpass = ""
+        My.Settings.haspass = False
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button23.Click
+        Form1.Button12_Click(sender, e)
+        ListBox1.Items.Clear()
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button25.Click
+        If ComboBox1.SelectedIndex >= 0 Then
+            My.Settings.searchengine = ComboBox1.Text
+        End If
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button26.Click
+        My.Settings.IsEnglish = (ComboBox2.SelectedIndex = 1)
+    End Sub
+
+    ''' <summary>
+    ''' The user picture "1" to "5": green, blue, pink, orange, grey, as Form1_Load shows it.
+    ''' </summary>
+    Private Sub Button29_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button29.Click
+        If ComboBox3.SelectedIndex >= 0 Then
+            My.Settings.userpicture = CStr(ComboBox3.SelectedIndex + 1)
+            PictureBox40.Image = {My.Resources.green, My.Resources.blue, My.Resources.pink, My.Resources.orange, My.Resources.grey}(ComboBox3.SelectedIndex)
+        End If
+    End Sub
+
+    Private Sub Settings_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        If My.Settings.IsEnglish = True Then
+            Label1.Text = "Settings"
+            Label76.Text = "User picture:"
+            ComboBox3.Items.Clear()
+            ComboBox3.Items.AddRange({"Green", "Blue", "Pink", "Orange", "Grey"})
+            Label41.Text = "Sounds"
+            Label50.Text = "Search engine:"
+            Label52.Text = "Language:"
+            Label37.Text = "Search from the address bar"
+            Label30.Text = "Homepage:"
+            Button18.Text = "Current page"
+            Button19.Text = "Speed dial"
+            Label36.Text = "User name:"
+            Button20.Text = "Change"
+            Label49.Text = "Block dangerous sites"
+            Label59.Text = "Block pop-ups"
+            Label29.Text = "Share my location"
+            Label70.Text = "Allow cookies"
+            Label72.Text = "Allow JavaScript"
+            Label74.Text = "Allow plugins"
+            Label63.Text = "Use the cache:"
+            Label64.Text = "Load pictures:"
+            Label65.Text = "Last page at start:"
+            Label32.Text = "Password:"
+            Button21.Text = "Set"
+            Button22.Text = "Remove"
+            Label33.Text = "History:"
+            Button23.Text = "Clear"
+            Button28.Text = "Show"
+            Label8.Text = "History"
+            Label14.Text = "Loading..."
+            For Each apply As Button In {Button25, Button26, Button29}
+                apply.Text = "Apply"
+            Next
+        End If
+        ShowSwitches()
+        ComboBox1.SelectedItem = My.Settings.searchengine
+        ComboBox2.SelectedIndex = If(My.Settings.IsEnglish, 1, 0)
+        ComboBox3.SelectedIndex = Array.IndexOf({"1", "2", "3", "4", "5"}, My.Settings.userpicture)
+        Label45.Text = My.Settings.homepage
+        Label38.Text = My.Settings.username
+        Label10.Text = "Version " & My.Application.Info.Version.ToString()
+        LoadingHistory.Visible = True
+        VerlaufLoader.RunWorkerAsync()
+    End Sub
+
+    Private Sub VerlaufLoader_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles VerlaufLoader.DoWork
+        e.Result = My.Settings.VerlaufAgent.Cast(Of Object)().ToArray()
+    End Sub
+
+    Private Sub VerlaufLoader_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles VerlaufLoader.RunWorkerCompleted
+        ListBox1.Items.AddRange(CType(e.Result, Object()))
+        LoadingHistory.Visible = False
+    End Sub
+
+    Private Sub Settings_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.Save()
+    End Sub
+
 End Class

@@ -41,13 +41,21 @@ Public MustInherit Class Browser
 
     ''' <summary>What the modal windows said that were closed, as a user would close them.</summary>
     Protected ReadOnly Dialogs As New List(Of String)
+    ''' <summary>What the user types into an input box before OK; Nothing cancels it.</summary>
+    Protected Answer As String
     Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 20, .Enabled = True}
 
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each modal As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
             Dim message = modal.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dialogs.Add(If(message Is Nothing, modal.Text, CStr(message.GetValue(modal))))
-            modal.Close()
+            Dim input As TextBox = modal.Controls.OfType(Of TextBox)().FirstOrDefault()
+            If input IsNot Nothing AndAlso Answer IsNot Nothing Then
+                input.Text = Answer
+                modal.DialogResult = DialogResult.OK
+            Else
+                modal.Close()
+            End If
         Next
     End Sub
 
