@@ -82,6 +82,9 @@ Public Class MenuTests
         Dialogs.Clear()
         main.ToolStripMenuItem13.PerformClick()
         Assert.NotEmpty(Dialogs)
+        Dialogs.Clear()
+        main.OpenToolStripMenuItem.PerformClick()
+        Assert.Single(Dialogs)
     End Sub
 
     <Fact>
@@ -111,7 +114,15 @@ Public Class MenuTests
         main.ToolStripMenuItem4.PerformClick()
         WaitFor(Function() main.TabControl1.SelectedTab.Text = "Slot drei")
         main.SchnellzugriffeToolStripMenuItem.PerformClick()
-        Assert.Equal(Settings.L1, Forms.Favoriten.L1.Text)
+        Dim dial = Forms.Favoriten
+        Assert.Equal(Settings.L1, dial.L1.Text)
+        Click(dial.X2)
+        Assert.Equal("", Settings.L2)
+        Click(dial.P2)
+        Assert.Equal(main.ToolStripComboBox1.Text, Settings.L2)
+        Click(dial.L1)
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Favorit")
+        Assert.True(dial.IsDisposed)
     End Sub
 
     <Fact>

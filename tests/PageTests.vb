@@ -7,7 +7,8 @@ Public Class PageTests
     Public Sub A_finished_load_shows_title_address_and_keeps_history()
         Dim main = Start()
         Page("done.html", "Fertig geladen")
-        Enter(main, Site & "done.html")
+        main.ToolStripComboBox1.Text = Site & "done.html"
+        main.ToolStripButton3.PerformClick()
         WaitFor(Function() main.TabControl1.SelectedTab.Text = "Fertig geladen")
         Assert.Equal("Fertig geladen - elnevio", main.Text)
         Assert.Equal(Site & "done.html", main.ToolStripComboBox1.Text)
@@ -30,6 +31,44 @@ Public Class PageTests
         WaitFor(Function() main.TabControl1.SelectedTab.ImageIndex = 2)
         Assert.Contains("Die Seite konnte nicht geladen werden.", Tab(main).DocumentText)
         Assert.Contains("404", main.Label78.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Loading_shows_the_share_done_in_the_progress_bar()
+        Dim main = Start()
+        Dim widths As New List(Of Integer)
+        AddHandler Tab(main).ProgressChanged, Sub(s, e) widths.Add(If(main.ladebalken.Visible, main.ladebalken.Width, -1))
+        Visit(main, Page("bar.html", "Balken"), "Balken")
+        Assert.Equal({CInt(main.border.Width * 0.1), -1}, widths)
+    End Sub
+
+    <Fact>
+    Public Sub A_listed_site_is_blocked_with_a_notice()
+        Dim main = Start()
+        Visit(main, Page("before.html", "Vorher"), "Vorher")
+        main.ToolStripComboBox1.Text = "http://stop-sign.com/"
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Neuer Tab")
+        Assert.Equal("about:blank", Tab(main).Url.AbsoluteUri)
+        Assert.NotNull(main.NotiPlace1.Image)
+    End Sub
+
+    <Fact>
+    Public Sub A_download_asks_where_to_save_it()
+        File.WriteAllBytes(Path.Combine(Pages, "setup.zip"), {1, 2, 3})
+        Dim main = Start()
+        Tab(main).Navigate(Site & "setup.zip")
+        WaitFor(Function() Dialogs.Count = 1)
+    End Sub
+
+    <Fact>
+    Public Sub Search_box_searches_with_the_chosen_engine()
+        Settings.searchengine = "Bing"
+        Dim main = Start()
+        Dim visited As String = ""
+        AddHandler Tab(main).Navigating, Sub(s, e) visited = e.Url.AbsoluteUri
+        main.ToolStripComboBox2.Text = "Größe über"
+        Press(main.ToolStripComboBox2.ComboBox, Chr(13))
+        Assert.Equal("http://www.bing.com/search?q=Groesse+ueber&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all", visited)
     End Sub
 
     <Fact>

@@ -14,6 +14,32 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub English_start_shows_english_texts_user_and_speed_dial()
+        Settings.IsEnglish = True
+        Settings.username = "Bob"
+        Dim main = Start()
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "New Tab")
+        Assert.Equal("New Tab - elnevio", main.Text)
+        Assert.Contains("Speed dial", Tab(main).DocumentText)
+        Assert.Equal("Bob", main.USERToolStripMenuItem.Text)
+        Assert.Equal("Restore tab", main.TabWiederherstellenToolStripMenuItem.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Resize_and_close_keep_the_window_size()
+        Dim main = Start()
+        main.Size = New Drawing.Size(900, 600)
+        Assert.Equal(900, Settings.X)
+        Assert.Equal(700, main.ToolStripComboBox1.Width)
+        Settings.keeprun = True
+        main.Close()
+        Assert.False(main.IsDisposed)
+        Assert.False(main.Visible)
+        ' Mono leaves a NotifyIcon out of its form's container, so the form does not dispose it.
+        main.NotifyIcon1.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Start_with_an_address_opens_that_page()
         CommandLine(Page("first.html", "Erste Seite"))
         Dim main = Start()
