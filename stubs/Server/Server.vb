@@ -23,7 +23,9 @@ Public Module Server
         Using client
             Dim stream As NetworkStream = client.GetStream()
             Dim reader As New StreamReader(stream, Encoding.ASCII)
-            Dim target As String = reader.ReadLine().Split(" "c)(1)
+            Dim request As String = reader.ReadLine()
+            If request Is Nothing Then Return
+            Dim target As String = request.Split(" "c)(1)
             Dim host As String = ""
             Dim line As String = reader.ReadLine()
             Do While line <> ""
