@@ -15,9 +15,10 @@ Public Class Form29
         Label1.Text = "Version " & My.Application.Info.Version.ToString()
         Try
             Dim served As String = New Net.WebClient().DownloadString("http://updates.example/browser/Strings/updatestring.txt")
-            If IsNewer(served) And My.Settings.IsEnglish Then
+            Dim newer As Boolean = IsNewer(served)
+            If newer And My.Settings.IsEnglish Then
                 Label2.Text = "A newer version is available: " & served.Trim()
-            ElseIf IsNewer(served) Then
+            ElseIf newer Then
                 Label2.Text = "Eine neuere Version ist verfügbar: " & served.Trim()
             ElseIf My.Settings.IsEnglish Then
                 Label2.Text = "elnevio is up to date."
