@@ -61,7 +61,10 @@ Public MustInherit Class Browser
 
     Public Sub New()
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Settings.Reset()
+        ' Mono's Reset reads back what the last run saved, so each setting gets its default here.
+        For Each setting As System.Configuration.SettingsProperty In Settings.Properties
+            Settings(setting.Name) = New System.Configuration.SettingsPropertyValue(setting).PropertyValue
+        Next
         Settings.StartUpChecker = False
         Settings.SmartSaveTrue = False
         Settings.AudioChecker = False
