@@ -272,7 +272,7 @@ Partial Public Class Form1
     Private Sub TaschenrechnerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
     End Sub
 
-    Private Sub ÜberToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÜberToolStripMenuItem.Click
+    Friend Sub ÜberToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÜberToolStripMenuItem.Click
         ' The About page reuses the Settings form. It shows PanAbout, moves PictureBox1, and sets
         ' the caption from IsEnglish.
         Settings.Show()

@@ -368,7 +368,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The settings form opens with PanSet shown and its title set to the current language.
     ''' </summary>
-    Private Sub MehrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrToolStripMenuItem.Click, ToolStripMenuItem21.Click, USERToolStripMenuItem.Click
+    Friend Sub MehrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrToolStripMenuItem.Click, ToolStripMenuItem21.Click, USERToolStripMenuItem.Click
         Settings.Show()
         Settings.PanSet.Visible = True
         If My.Settings.IsEnglish = True Then

@@ -209,7 +209,7 @@ Partial Class Form1
     ''' <summary>
     ''' The history page of the Settings window.
     ''' </summary>
-    Private Sub ShowHistoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHistoreToolStripMenuItem.Click, VerlaufToolStripMenuItem.Click
+    Friend Sub ShowHistoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHistoreToolStripMenuItem.Click, VerlaufToolStripMenuItem.Click
         Settings.Show()
         If My.Settings.IsEnglish = True Then
             Settings.Text = "History"

@@ -156,17 +156,11 @@ Partial Public Class Settings
     ''' </summary>
     Private Sub Label1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label1.Click, PictureBox2.Click, Button28.Click
         If sender Is Label1 Then
-            PanSet.Visible = True
-            PictureBox1.Location = New Point(56, 0)
-            Text = If(My.Settings.IsEnglish, "Settings", "Einstellungen")
+            Form1.MehrToolStripMenuItem_Click(sender, e)
         ElseIf sender Is PictureBox2 Then
-            PanAbout.Visible = True
-            PictureBox1.Location = New Point(324, 0)
-            Text = If(My.Settings.IsEnglish, "About", "Über")
+            Form1.ÜberToolStripMenuItem_Click(sender, e)
         Else
-            PanHistory.Visible = True
-            PictureBox1.Location = New Point(190, 0)
-            Text = If(My.Settings.IsEnglish, "History", "Verlauf")
+            Form1.ShowHistoreToolStripMenuItem_Click(sender, e)
         End If
     End Sub
 
