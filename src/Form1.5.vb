@@ -64,7 +64,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub NeuerTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTabToolStripMenuItem.Click, NewTabToolStripMenuItem.Click
+    Private Sub NeuerTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTabToolStripMenuItem.Click, NewTabToolStripMenuItem.Click, TabHinzufügenToolStripMenuItem.Click, TabHinzufügenToolStripMenuItem1.Click
         ' ready is False for the whole setup of the new tab and True only after the settings,
         ' start page and titles are applied.
         ready = False
@@ -329,8 +329,8 @@ Partial Public Class Form1
         End If
         newtab = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).DocumentTitle
         ' An address already in the combo box only updates the text. A new address is kept out of
-        ' the combo box and out of this history add in incognito mode, and is added to both
-        ' otherwise. PrivateBrowsing is set only on this new-address path.
+        ' the combo box and out of the history in incognito mode, and is added to both otherwise.
+        ' PrivateBrowsing is set only on this new-address path.
         If ToolStripComboBox1.Items.Contains(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri) Then
             ToolStripComboBox1.Text = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri
         ElseIf Incognito = True Then
@@ -389,7 +389,6 @@ Partial Public Class Form1
             Panel6.Visible = False
             StatusStrip1.Visible = False
         End If
-        My.Settings.VerlaufAgent.Add(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri)
         url = New Uri(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri)
         DoWork()
     End Sub

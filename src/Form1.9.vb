@@ -292,7 +292,7 @@ Partial Public Class Form1
     ''' This path leaves AllowDownloads at its default. It also does not move border or ToolStrip1,
     ''' load a start page or set titles. It sets changer instead of ready.
     ''' </summary>
-    Private Sub TabHinzufügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabHinzufügenToolStripMenuItem.Click, TabHinzufügenToolStripMenuItem1.Click
+    Private Sub TabHinzufügenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'neuer Tab
         changer = True
 
@@ -403,7 +403,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub AddOnsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOnsToolStripMenuItem1.Click, StoreToolStripMenuItem.Click
+    Private Sub AddOnsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOnsToolStripMenuItem1.Click, StoreToolStripMenuItem.Click, TestToolStripMenuItem.Click
         AppLauncher.Show()
     End Sub
 

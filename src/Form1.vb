@@ -253,7 +253,7 @@ Partial Class Form1
         CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(pages(sender))
     End Sub
 
-    Private Sub SchnellzugriffeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchnellzugriffeToolStripMenuItem.Click
+    Private Sub SchnellzugriffeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchnellzugriffeToolStripMenuItem.Click, FavoritenToolStripMenuItem1.Click
         Favoriten.Show()
     End Sub
 
@@ -280,12 +280,18 @@ Partial Class Form1
     End Sub
 
     ''' <summary>
-    ''' Ctrl+1 to Ctrl+9 open speed-dial slot 1 to 9.
+    ''' MainStrip belongs to no control, so its keys come here: F11 switches fullscreen, and the
+    ''' hidden Debug menu's keys click their item.
     ''' </summary>
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.Control AndAlso e.KeyCode >= Keys.D1 AndAlso e.KeyCode <= Keys.D9 Then
-            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate("about:fav" & (e.KeyCode - Keys.D0))
+        If e.KeyData = VollbildmodusToolStripMenuItem.ShortcutKeys Then
+            VollbildmodusToolStripMenuItem.Checked = Not VollbildmodusToolStripMenuItem.Checked
         End If
+        For Each item As ToolStripMenuItem In DebugToolStripMenuItem.DropDownItems
+            If e.KeyData = item.ShortcutKeys Then
+                item.PerformClick()
+            End If
+        Next
     End Sub
 
     Private Sub IncognitoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncognitoToolStripMenuItem.Click
@@ -370,7 +376,7 @@ Partial Class Form1
 
     ''' <summary>
     ''' The stored password unlocks and puts the entry back for the next lock; another text leaves
-    ''' the browser locked.
+    ''' the browser locked and shows the wrong-password mark.
     ''' </summary>
     Private Sub PictureBox27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox27.Click
         If TextBox4.Text = My.Settings.userpass Then
@@ -381,7 +387,16 @@ Partial Class Form1
             PictureBox27.Visible = False
             Label56.Visible = True
             PictureBox28.Visible = True
+        Else
+            PictureBox26.Visible = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' New text takes away the wrong-password mark.
+    ''' </summary>
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
+        PictureBox26.Visible = False
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
@@ -475,4 +490,15 @@ Partial Class Form1
         Next
     End Sub
 
+    ''' <summary>
+    ''' "Beenden" in the main menu and in the tray menu ends the program, also with keeprun on.
+    ''' </summary>
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click, BeendenToolStripMenuItem1.Click
+        shutter = True
+        Me.Close()
+    End Sub
+
+    Private Sub ElnevioÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElnevioÖffnenToolStripMenuItem.Click
+        Me.Show()
+    End Sub
 End Class

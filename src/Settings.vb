@@ -188,12 +188,14 @@ Partial Public Class Settings
         If password <> "" Then
             My.Settings.userpass = password
             My.Settings.haspass = True
+            Form1.SperrenToolStripMenuItem.Enabled = True
         End If
     End Sub
 
     Private Sub Button22_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button22.Click
         My.Settings.userpass = ""
         My.Settings.haspass = False
+        Form1.SperrenToolStripMenuItem.Enabled = False
     End Sub
 
     Private Sub Button23_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button23.Click

@@ -98,7 +98,7 @@ Public MustInherit Class Browser
     ''' <summary>Types the text into the address box and presses Enter.</summary>
     Protected Shared Sub Enter(main As elnevio.Form1, text As String)
         main.ToolStripComboBox1.Text = text
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.ToolStripComboBox1.ComboBox, {New KeyEventArgs(Keys.Enter)})
+        Press(main.ToolStripComboBox1.ComboBox, Keys.Enter)
     End Sub
 
     ''' <summary>Navigates the selected tab and waits until the page with that title is shown.</summary>
@@ -110,6 +110,11 @@ Public MustInherit Class Browser
     ''' <summary>Presses a key on the control, as the keyboard does.</summary>
     Protected Shared Sub Press(target As Control, key As Char)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyPressEventArgs(key)})
+    End Sub
+
+    ''' <summary>Presses the keys down on the control, as the keyboard does.</summary>
+    Protected Shared Sub Press(target As Control, keys As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyEventArgs(keys)})
     End Sub
 
     ''' <summary>Clicks the control, as the mouse does.</summary>

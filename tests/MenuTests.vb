@@ -47,6 +47,10 @@ Public Class MenuTests
     Public Sub Tabs_open_close_restore_and_switch()
         Dim main = Start()
         Visit(main, Page("one.html", "Eins"), "Eins")
+        Assert.Equal(1, Settings.VerlaufAgent.Cast(Of String)().Count(Function(address) address = main.ToolStripComboBox1.Text))
+        main.TabHinzufügenToolStripMenuItem1.PerformClick()
+        WaitFor(Function() main.TabControl1.SelectedTab.Text = "Neuer Tab")
+        main.TabLöschenToolStripMenuItem1.PerformClick()
         main.NewTabToolStripMenuItem.PerformClick()
         Assert.Equal(2, main.TabControl1.TabCount)
         Assert.Equal("Neuer Tab", main.TabControl1.SelectedTab.Text)
@@ -90,13 +94,13 @@ Public Class MenuTests
     <Fact>
     Public Sub Full_screen_hides_the_bars_and_comes_back()
         Dim main = Start()
-        main.VollbildmodusToolStripMenuItem.PerformClick()
+        Press(main, Keys.F11)
         Assert.Equal(FormBorderStyle.None, main.FormBorderStyle)
         Assert.True(main.Panel7.Visible)
         Assert.False(main.ToolStrip1.Visible)
         main.Button15.PerformClick()
         Assert.False(main.Panel7.Visible)
-        main.VollbildmodusToolStripMenuItem.PerformClick()
+        Press(main, Keys.F11)
         Assert.Equal(FormBorderStyle.Sizable, main.FormBorderStyle)
         Assert.True(main.ToolStrip1.Visible)
     End Sub
@@ -109,7 +113,7 @@ Public Class MenuTests
         Assert.Equal(main.ToolStripComboBox1.Text, Settings.L1)
         Settings.L2 = Page("zwei.html", "Slot zwei")
         Settings.L3 = Page("drei.html", "Slot drei")
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {New KeyEventArgs(Keys.Control Or Keys.D2)})
+        Press(main, Keys.Control Or Keys.D2)
         WaitFor(Function() main.TabControl1.SelectedTab.Text = "Slot zwei")
         main.ToolStripMenuItem4.PerformClick()
         WaitFor(Function() main.TabControl1.SelectedTab.Text = "Slot drei")
@@ -138,12 +142,14 @@ Public Class MenuTests
     <Fact>
     Public Sub Incognito_window_keeps_no_history()
         Dim main = Start()
-        main.IncognitoToolStripMenuItem.PerformClick()
+        Dim history As Integer = Settings.VerlaufAgent.Count
+        Press(main, Keys.Control Or Keys.Shift Or Keys.N)
         Dim secret = Application.OpenForms.OfType(Of elnevio.Form1)().Single(Function(f) f.Incognito)
         WaitFor(Function() Not Tab(secret).IsBusy AndAlso Tab(secret).Url IsNot Nothing)
         Visit(secret, Page("secret.html", "Geheim"), "Geheim")
         Assert.Equal("Geheim - elnevio (Incognito)", secret.Text)
         Assert.DoesNotContain(New Uri(Path.Combine(Pages, "secret.html")).AbsoluteUri, secret.ToolStripComboBox1.Items.Cast(Of String)())
+        Assert.Equal(history, Settings.VerlaufAgent.Count)
     End Sub
 
     <Fact>
@@ -151,6 +157,11 @@ Public Class MenuTests
         Dim main = Start()
         main.StoreToolStripMenuItem.PerformClick()
         Assert.True(Forms.AppLauncher.Visible)
+        Forms.AppLauncher.Close()
+        main.TestToolStripMenuItem.PerformClick()
+        Assert.True(Forms.AppLauncher.Visible)
+        main.FavoritenToolStripMenuItem1.PerformClick()
+        Assert.True(Forms.Favoriten.Visible)
         main.USERToolStripMenuItem.PerformClick()
         Assert.True(Forms.Settings.PanSet.Visible)
         main.ToolStripComboBox2.Text = "Suchen"

@@ -29,7 +29,9 @@ Public Class PanelTests
         main.TextBox4.Text = "falsch"
         Press(main.TextBox4, Chr(13))
         Assert.True(main.passpanel.Visible)
+        Assert.True(main.PictureBox26.Visible)
         main.TextBox4.Text = "geheim"
+        Assert.False(main.PictureBox26.Visible)
         Press(main.TextBox4, Chr(13))
         Assert.False(main.passpanel.Visible)
         main.SperrenToolStripMenuItem.PerformClick()
@@ -59,7 +61,9 @@ Public Class PanelTests
         main.Panel6.Visible = True
         Click(main.Panel8)
         Click(main.Label25)
-        main.ToolStripMenuItem26.PerformClick()
+        Press(main, Keys.Control Or Keys.Oemplus)
+        Press(main, Keys.Control Or Keys.OemMinus)
+        Press(main, Keys.Control Or Keys.OemMinus)
         Assert.True(main.Panel13.Visible)
         Assert.False(main.Panel8.Visible)
         Tab(main).Navigate(Page("slow.html", "Langsam"))

@@ -57,6 +57,7 @@ Public Class SettingsTests
         Assert.Equal("DuckDuckGo", Settings.searchengine)
         Assert.Equal("Anna", Settings.username)
         Assert.True(Settings.haspass)
+        Assert.True(main.SperrenToolStripMenuItem.Enabled)
 
         Dim visited As String = ""
         AddHandler Tab(main).Navigating, Sub(s, e) visited = e.Url.AbsoluteUri
@@ -73,6 +74,8 @@ Public Class SettingsTests
         again.TextBox4.Text = "geheim"
         Click(again.PictureBox27)
         Assert.False(again.passpanel.Visible)
+        window.Button22.PerformClick()
+        Assert.False(again.SperrenToolStripMenuItem.Enabled)
     End Sub
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Resize_and_close_keep_the_window_size()
+    Public Sub Resize_keeps_the_size_and_close_hides_to_the_tray_until_quit()
         Dim main = Start()
         main.Size = New Drawing.Size(900, 600)
         Assert.Equal(900, Settings.X)
@@ -35,8 +35,22 @@ Public Class StartTests
         main.Close()
         Assert.False(main.IsDisposed)
         Assert.False(main.Visible)
+        main.ElnevioÖffnenToolStripMenuItem.PerformClick()
+        Assert.True(main.Visible)
+        main.BeendenToolStripMenuItem1.PerformClick()
+        Assert.True(main.IsDisposed)
         ' Mono leaves a NotifyIcon out of its form's container, so the form does not dispose it.
         main.NotifyIcon1.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Program_config_gives_each_setting_its_default_for_Mono_to_save()
+        Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(elnevio.Form1).Assembly.Location)
+        Dim kept = CType(config.GetSection("applicationSettings/elnevio.My.MySettings"), Configuration.ClientSettingsSection).Settings
+        For Each setting As Configuration.SettingsProperty In Settings.Properties
+            Dim stored As New Configuration.SettingsPropertyValue(setting) With {.SerializedValue = kept.Get(setting.Name).Value.ValueXml.InnerXml}
+            Assert.Equal(New Configuration.SettingsPropertyValue(setting).PropertyValue, stored.PropertyValue)
+        Next
     End Sub
 
     <Fact>
