@@ -62,6 +62,7 @@ Public Class PanelTests
         Click(main.Panel8)
         Click(main.Label25)
         Press(main, Keys.Control Or Keys.Oemplus)
+        Assert.Equal("2", main.Label25.Text)
         Press(main, Keys.Control Or Keys.OemMinus)
         Press(main, Keys.Control Or Keys.OemMinus)
         Assert.True(main.Panel13.Visible)
