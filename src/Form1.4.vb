@@ -26,36 +26,35 @@ Partial Public Class Form1
         browse.AllowDownloads = True
         browse.Dock = DockStyle.Fill
         browse.ContextMenuStrip = ContextMenuStrip2
-        ' These settings run before SelectTab below, so SelectedTab is still the tab that was
-        ' selected when the request arrived, and Item(0) is that tab's browser.
+        ' These settings go to the new browser before it is added to its tab.
         If My.Settings.cookie = True Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).AllowCookies = True
+            browse.AllowCookies = True
         ElseIf My.Settings.cookie = False Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).AllowCookies = False
+            browse.AllowCookies = False
         End If
 
         If My.Settings.actuallyjava = True Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).UseJavaScript = True
+            browse.UseJavaScript = True
         ElseIf My.Settings.actuallyjava = False Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).UseJavaScript = False
+            browse.UseJavaScript = False
         End If
 
         If My.Settings.useplugin = True Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.AllowPlugins = True
+            browse.Preferences.AllowPlugins = True
         ElseIf My.Settings.useplugin = False Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.AllowPlugins = False
+            browse.Preferences.AllowPlugins = False
         End If
 
         If My.Settings.usecache = True Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.UseCache = True
+            browse.Preferences.UseCache = True
         ElseIf My.Settings.usecache = False Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.UseCache = False
+            browse.Preferences.UseCache = False
         End If
 
         If My.Settings.loadimages = True Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.LoadImages = True
+            browse.Preferences.LoadImages = True
         ElseIf My.Settings.loadimages = False Then
-            CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Preferences.LoadImages = False
+            browse.Preferences.LoadImages = False
         End If
 
 
@@ -84,7 +83,6 @@ Partial Public Class Form1
         ' The new browser gets the same handler, so windows it requests also open as further tabs.
         AddHandler browse.NewWindowRequest, AddressOf Me.WebBrowser_NewWindowRequest
         AddHandler browse.NewWindowCreated, AddressOf Me.WebBrowser_NewWindowOpened
-        AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.Navigating, AddressOf Me.Busy
         AddHandler browse.DangerousSiteDetected, AddressOf Me.DangerousSite
         AddHandler browse.PluginFailed, AddressOf Me.Pluginfehler
@@ -283,12 +281,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Takes no parameters. Visual Basic relaxed delegate conversion lets it be attached to
-    ''' DangerousSiteDetected, so the event's arguments are ignored.
+    ''' Handles DangerousSiteDetected, whose sender is the browser that found the site. The site
+    ''' filter calls it without arguments, for the selected tab.
     ''' </summary>
-    Private Sub DangerousSite()
-        ' The selected tab is moved to about:blank before the notice is shown.
-        CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Navigate("about:blank")
+    Private Sub DangerousSite(Optional ByVal sender As Object = Nothing, Optional ByVal e As EventArgs = Nothing)
+        ' That browser, or else the selected tab, is moved to about:blank before the notice is shown.
+        CType(If(sender, TabControl1.SelectedTab.Controls.Item(0)), WebKitBrowser).Navigate("about:blank")
         If SlotUsed1 = False Then
             If My.Settings.IsEnglish = False Then
                 NotiPlace1.Image = My.Resources.Siteblocked
@@ -355,7 +353,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DownloadBegin(ByVal sender As Object, ByVal e As WebKit.FileDownloadBeginEventArgs)
-        SaveFileDialog1.ShowDialog(e.Download)
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllBytes(SaveFileDialog1.FileName, e.Download, False)
+        End If
     End Sub
 
     Private Sub Loading(ByVal sender As Object, ByVal e As WebKit.ProgressChangesEventArgs)

@@ -73,7 +73,6 @@ Partial Public Class Form1
         b.Name = "b1"
         b.Dock = DockStyle.Fill
         b.ContextMenuStrip = ContextMenuStrip2
-        AddHandler b.DocumentCompleted, AddressOf browse_done
         TabControl1.TabPages.Add(CStr(i), "Tab " & (i + 1))
         ' SelectTab(i) finds the new page only while i equals the page count before the Add, so i
         ' must go up by one for each added page and down by one for each removed page.
@@ -426,7 +425,7 @@ Partial Public Class Form1
 
                     ' Exit Sub skips the shared removal at the end, so each path removes exactly
                     ' one page and decrements i once.
-                    TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                    RemoveSelectedTab()
                     i = i - 1
                     Exit Sub
                 Else
@@ -437,7 +436,7 @@ Partial Public Class Form1
             ElseIf My.Settings.IsEnglish = True Then
                 If TabControl1.SelectedTab.Text = "New Tab" Then
 
-                    TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                    RemoveSelectedTab()
                     i = i - 1
                     Exit Sub
                 Else
@@ -446,7 +445,7 @@ Partial Public Class Form1
                 End If
             End If
 
-            TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+            RemoveSelectedTab()
             i = i - 1
         End If
 

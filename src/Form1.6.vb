@@ -101,19 +101,23 @@ Partial Public Class Form1
         ElseIf ToolStripComboBox1.Text = "about:myip" Then
             ' The download blocks the UI thread until the reply arrives. The temp file has a fixed
             ' name in the program folder, so the read and the delete must follow in this order. If
-            ' the read fails, the file is left behind.
-            My.Computer.Network.DownloadFile("http://checkip.dyndns.org/", My.Application.Info.DirectoryPath & "\ip.tmp")
-            Dim ipstring As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\ip.tmp")
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\ip.tmp")
+            ' the read fails, the file is left behind. Any failure shows its message.
+            Try
+                My.Computer.Network.DownloadFile("http://checkip.dyndns.org/", My.Application.Info.DirectoryPath & "\ip.tmp")
+                Dim ipstring As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\ip.tmp")
+                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\ip.tmp")
 
-            ' Keeps the text after the first ": ". For a 30-character reply with ": " at index 10,
-            ' Right takes 30 - 10 - 2 = 18 characters. If ": " is missing, IndexOf gives -1 and
-            ' only the first character is dropped.
-            ipstring = Microsoft.VisualBasic.Right(ipstring, ipstring.Length - ipstring.IndexOf(": ") - 2)
-            ' Cuts the text just before "</body>". If that tag is missing, IndexOf gives -1 and
-            ' Left throws an ArgumentException for the negative length.
-            ipstring = Microsoft.VisualBasic.Left(ipstring, ipstring.IndexOf("</body>"))
-            ToolStripComboBox1.Text = ipstring
+                ' Keeps the text after the first ": ". For a 30-character reply with ": " at index 10,
+                ' Right takes 30 - 10 - 2 = 18 characters. If ": " is missing, IndexOf gives -1 and
+                ' only the first character is dropped.
+                ipstring = Microsoft.VisualBasic.Right(ipstring, ipstring.Length - ipstring.IndexOf(": ") - 2)
+                ' Cuts the text just before "</body>". If that tag is missing, IndexOf gives -1 and
+                ' Left throws an ArgumentException for the negative length, which is shown too.
+                ipstring = Microsoft.VisualBasic.Left(ipstring, ipstring.IndexOf("</body>"))
+                ToolStripComboBox1.Text = ipstring
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            End Try
         Else
             ' The typed text is passed to Navigate unchanged, with no scheme added.
             CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(ToolStripComboBox1.Text)
@@ -182,7 +186,6 @@ Partial Public Class Form1
 
         'Hinzufügen der EventHandler
 
-        AddHandler BrowserFrame1.DocumentCompleted, AddressOf Me.browse_done
         AddHandler BrowserFrame1.DocumentCompleted, AddressOf Me.browse_done
         AddHandler BrowserFrame1.Navigating, AddressOf Me.Busy
         AddHandler BrowserFrame1.DownloadBegin, AddressOf Me.DownloadBegin

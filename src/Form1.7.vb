@@ -113,15 +113,18 @@ Partial Public Class Form1
                     My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Asterisk)
                 End If
             ElseIf ToolStripComboBox1.Text = "about:myip" Then
-                ' There is no Try here, so a failed download or read throws out of the handler.
-                ' The temporary file sits in the application folder and is deleted right after
-                ' reading.
-                My.Computer.Network.DownloadFile("http://checkip.dyndns.org/", My.Application.Info.DirectoryPath & "\ip.tmp")
-                Dim myip As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\ip.tmp")
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\ip.tmp")
-                myip = Microsoft.VisualBasic.Right(myip, myip.Length - myip.IndexOf(": ") - 2)
-                myip = Microsoft.VisualBasic.Left(myip, myip.IndexOf("</body>"))
-                ToolStripComboBox1.Text = myip
+                ' A failed download or read shows its message. The temporary file sits in the
+                ' application folder and is deleted right after reading.
+                Try
+                    My.Computer.Network.DownloadFile("http://checkip.dyndns.org/", My.Application.Info.DirectoryPath & "\ip.tmp")
+                    Dim myip As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\ip.tmp")
+                    My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\ip.tmp")
+                    myip = Microsoft.VisualBasic.Right(myip, myip.Length - myip.IndexOf(": ") - 2)
+                    myip = Microsoft.VisualBasic.Left(myip, myip.IndexOf("</body>"))
+                    ToolStripComboBox1.Text = myip
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                End Try
             ElseIf ToolStripComboBox1.Text = "about:brivirio" Then
                 ToolStripComboBox1.Text = "© 2012 brivirio. Viel Spaß!;-)"
             ElseIf ToolStripComboBox1.Text = "about:dolan" Then
@@ -164,7 +167,9 @@ Partial Public Class Form1
                 End If
             ElseIf My.Settings.smartbox = False Then
                 DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(ToolStripComboBox1.Text)
-                My.Settings.suchagent.Add(ToolStripComboBox2.Text)
+                If Incognito = False Then
+                    My.Settings.suchagent.Add(ToolStripComboBox1.Text)
+                End If
             End If
             e.Handled = True
         Else
@@ -189,7 +194,7 @@ Partial Public Class Form1
     Public Function ÜberprüfeURL(ByVal URL As String) As String
         Dim Inhalttemp As String
         Inhalttemp = URL
-        If Not Inhalttemp.StartsWith("http://") Then
+        If Not Inhalttemp.StartsWith("http://", StringComparison.OrdinalIgnoreCase) And Not Inhalttemp.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Then
             Inhalttemp = "Http://" & URL
         End If
         Return Inhalttemp
@@ -300,21 +305,20 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The whole update runs in one Try with an empty Catch, so the first failure silently skips
-    ''' every later step. A failed favicon request leaves the back and forward buttons as they were
-    ''' for the previous tab.
+    ''' every later step. A failed favicon request has its own Try and skips only the icon.
     ''' </summary>
     Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Try
             Dim title As String
             title = DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).DocumentTitle
-            ' A title of exactly 20 characters is shown whole. Longer titles cut the tab's current
-            ' text, not the title, to 30 characters and add "...". If that text is shorter than
-            ' 30, Substring throws and the full title is used instead.
+            ' A title of exactly 20 characters is shown whole. Longer titles are cut to 30
+            ' characters and get "...", as browse_done does. If the title is shorter than 30,
+            ' Substring throws and the full title is used instead.
             If title.Length <= 20 Then
                 TabControl1.SelectedTab.Text = title
             ElseIf title.Length >= 20 Then
                 Try
-                    TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text.Substring(0, 30)
+                    TabControl1.SelectedTab.Text = title.Substring(0, 30)
                     TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text & "..."
                 Catch ex As Exception
                     TabControl1.SelectedTab.Text = title
@@ -338,12 +342,17 @@ Partial Public Class Form1
             Dim HostNameRaus As New Uri(DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Url.AbsoluteUri)
 
             If HostNameRaus.HostNameType = UriHostNameType.Dns Then
-                Dim favURL As String = "http://" & HostNameRaus.Host & "/favicon.ico"
-                Dim request As WebRequest = WebRequest.Create(favURL)
-                Dim response As HttpWebResponse = request.GetResponse()
-                Dim responseStream As IO.Stream = response.GetResponseStream()
-                Dim myFavicon As Image = Image.FromStream(responseStream)
-                ToolStripButton7.Image = myFavicon
+                Try
+                    Dim favURL As String = "http://" & HostNameRaus.Host & "/favicon.ico"
+                    Dim request As WebRequest = WebRequest.Create(favURL)
+                    ' The response is closed at End Using, so the picture is copied out of its stream.
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim responseStream As IO.Stream = response.GetResponseStream()
+                        Dim myFavicon As Image = New Bitmap(Image.FromStream(responseStream))
+                        ToolStripButton7.Image = myFavicon
+                    End Using
+                Catch ex As Exception
+                End Try
             End If
 
             ' CanGoBack and CanGoForward are read per tab, so the buttons follow the selected

@@ -806,7 +806,7 @@ Partial Public Class Form1
             WikipediaToolStripMenuItem.Visible = False
             KeineSmartTagsVerfügbarToolStripMenuItem.Visible = True
         End If
-        If InStr(ToolStripComboBox1.Text, "https://") Then
+        If ToolStripComboBox1.Text.StartsWith("https://") Then
             ToolStripComboBox1.ForeColor = Color.Green
             SecureLock.Visible = True
             ' The status text is German to match the rest of the interface. The Else branch must

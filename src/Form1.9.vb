@@ -51,36 +51,37 @@ Partial Public Class Form1
 
         ElseIf My.Settings.smartbox = False Then
             ' Only spaces and lowercase ä, ü, ö and ß are rewritten, and Replace is case
-            ' sensitive, so Ä, Ü and Ö pass through as typed. All other characters also go into
-            ' the URL unchanged. Example: "Größe über" becomes "Groesse+ueber".
+            ' sensitive, so Ä, Ü and Ö pass through as typed. Example: "Größe über" becomes
+            ' "Groesse+ueber". For the URL the query is encoded, each "+" standing for a space.
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace(" ", "+")
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ä", "ae")
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ü", "ue")
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ö", "oe")
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ß", "ss")
+            Dim query As String = WebUtility.UrlEncode(ToolStripComboBox2.Text.Replace("+", " "))
             ' The engine names are compared exactly. A setting that matches none of them leaves
             ' the page where it is. The searches always run in the selected tab, which must hold a
             ' WebKitBrowser at Controls(0).
             If My.Settings.searchengine = "Google" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.google.de/#sclient=elnevio&q=" & ToolStripComboBox2.Text)
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.google.de/#sclient=elnevio&q=" & query)
             End If
             If My.Settings.searchengine = "Yahoo" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & ToolStripComboBox2.Text & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708")
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & query & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708")
             End If
             If My.Settings.searchengine = "Bing" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.bing.com/search?q=" & ToolStripComboBox2.Text & "&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all")
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.bing.com/search?q=" & query & "&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all")
             End If
             If My.Settings.searchengine = "Wikipedia" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.wikipedia.org/w/index.php?title=Spezial%3ASuche&search=" & ToolStripComboBox2.Text & "&fulltext=1")
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.wikipedia.org/w/index.php?title=Spezial%3ASuche&search=" & query & "&fulltext=1")
             End If
             If My.Settings.searchengine = "DuckDuckGo" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://duckduckgo.com/?q=" & ToolStripComboBox2.Text)
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://duckduckgo.com/?q=" & query)
             End If
             If My.Settings.searchengine = "YouTube" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.youtube.com/results?search_query=" & ToolStripComboBox2.Text)
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.youtube.com/results?search_query=" & query)
             End If
             If My.Settings.searchengine = "Amazon" Then
-                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.amazon.com/s/field-keywords=" & ToolStripComboBox2.Text)
+                CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.amazon.com/s/field-keywords=" & query)
             End If
 
         End If
@@ -124,26 +125,28 @@ Partial Public Class Form1
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ß", "ss")
 
         End If
+        ' The URL gets the query encoded, each "+" standing for a space.
+        Dim query As String = WebUtility.UrlEncode(ToolStripComboBox2.Text.Replace("+", " "))
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Google" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.google.de/#sclient=elnevio&q=" & ToolStripComboBox2.Text)
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.google.de/#sclient=elnevio&q=" & query)
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Yahoo" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & ToolStripComboBox2.Text & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708")
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & query & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708")
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Bing" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.bing.com/search?q=" & ToolStripComboBox2.Text & "&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all")
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.bing.com/search?q=" & query & "&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all")
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Wikipedia" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.wikipedia.org/w/index.php?title=Spezial%3ASuche&search=" & ToolStripComboBox2.Text & "&fulltext=1")
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.wikipedia.org/w/index.php?title=Spezial%3ASuche&search=" & query & "&fulltext=1")
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "DuckDuckGo" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://duckduckgo.com/?q=" & ToolStripComboBox2.Text)
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://duckduckgo.com/?q=" & query)
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "YouTube" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.youtube.com/results?search_query=" & ToolStripComboBox2.Text)
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.youtube.com/results?search_query=" & query)
         End If
         If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Amazon" Then
-            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.amazon.com/s/field-keywords=" & ToolStripComboBox2.Text)
+            CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.amazon.com/s/field-keywords=" & query)
         End If
     End Sub
 
@@ -176,13 +179,11 @@ Partial Public Class Form1
         browse.Dock = DockStyle.Fill
         browse.ContextMenuStrip = ContextMenuStrip2
         AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
-        AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.DownloadBegin, AddressOf Me.DownloadBegin '' Download
         AddHandler browse.Error, AddressOf Me.NavigateError
         AddHandler browse.NewWindowRequest, AddressOf Me.WebBrowser_NewWindowRequest
 
         AddHandler browse.NewWindowCreated, AddressOf Me.WebBrowser_NewWindowOpened
-        AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.Navigating, AddressOf Me.Busy
         AddHandler browse.DangerousSiteDetected, AddressOf DangerousSite
         AddHandler browse.PluginFailed, AddressOf Me.Pluginfehler
@@ -282,10 +283,24 @@ Partial Public Class Form1
             lasttab = (CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebKit.WebKitBrowser).Url.AbsoluteUri)
             TabWiederherstellenToolStripMenuItem.Enabled = True
 
-            TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+            RemoveSelectedTab()
             ' Keeps i equal to the tab count so the next SelectTab(i) finds the new page.
             i = i - 1
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Removes the selected tab and releases it with its browser. border and ToolStrip1 stand on
+    ''' the newest tab; when that one closes, they first move to the tab selected next.
+    ''' </summary>
+    Private Sub RemoveSelectedTab()
+        Dim closed As TabPage = TabControl1.SelectedTab
+        TabControl1.TabPages.Remove(closed)
+        If ToolStrip1.Parent Is closed Then
+            border.Parent = TabControl1.SelectedTab
+            ToolStrip1.Parent = TabControl1.SelectedTab
+        End If
+        closed.Dispose()
     End Sub
 
     ''' <summary>
@@ -303,13 +318,11 @@ Partial Public Class Form1
         browse.Dock = DockStyle.Fill
         browse.ContextMenuStrip = ContextMenuStrip2
         AddHandler browse.DocumentCompleted, AddressOf browse_done
-        AddHandler browse.DocumentCompleted, AddressOf browse_done
         AddHandler browse.DownloadBegin, AddressOf DownloadBegin
         AddHandler browse.Error, AddressOf NavigateError
         AddHandler browse.NewWindowRequest, AddressOf WebBrowser_NewWindowRequest
 
         AddHandler browse.NewWindowCreated, AddressOf WebBrowser_NewWindowOpened
-        AddHandler browse.DocumentCompleted, AddressOf browse_done
         AddHandler browse.Navigating, AddressOf Busy
         AddHandler browse.DangerousSiteDetected, AddressOf DangerousSite
         AddHandler browse.PluginFailed, AddressOf Pluginfehler
@@ -561,14 +574,16 @@ Partial Public Class Form1
         Try
             Dim URLName As String
             Dim IconData As Image
-            ' URlHost is read from the argument but not used for the request.
+            ' The icon is asked for at the root of the argument's host.
             Dim URlHost As String = URl.Authority
 
-            URLName = CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebKit.WebKitBrowser).Url.AbsoluteUri
+            URLName = URl.Scheme & "://" & URlHost
             Dim MyHttp As WebRequest = HttpWebRequest.Create(URLName & "/favicon.ico")
-            Dim MyHttpResponse As WebResponse = MyHttp.GetResponse
-            Dim MyStream As New StreamReader(MyHttpResponse.GetResponseStream)
-            IconData = Image.FromStream(MyStream.BaseStream)
+            ' The response is closed at End Using, so the picture is copied out of its stream.
+            Using MyHttpResponse As WebResponse = MyHttp.GetResponse
+                Dim MyStream As New StreamReader(MyHttpResponse.GetResponseStream)
+                IconData = New Bitmap(Image.FromStream(MyStream.BaseStream))
+            End Using
             Return IconData
 
         Catch

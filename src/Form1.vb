@@ -68,10 +68,10 @@ Partial Class Form1
 
     ''' <summary>
     ''' The smartbox search: the address box text goes to the chosen engine in the selected tab,
-    ''' rewritten as ToolStripButton6_Click does.
+    ''' rewritten and encoded as ToolStripButton6_Click does.
     ''' </summary>
     Private Sub search()
-        Dim q As String = ToolStripComboBox1.Text.Replace(" ", "+").Replace("ä", "ae").Replace("ü", "ue").Replace("ö", "oe").Replace("ß", "ss")
+        Dim q As String = WebUtility.UrlEncode(ToolStripComboBox1.Text.Replace("ä", "ae").Replace("ü", "ue").Replace("ö", "oe").Replace("ß", "ss"))
         Dim engines As New Dictionary(Of String, String) From {
             {"Google", "http://www.google.de/#sclient=elnevio&q=" & q},
             {"Yahoo", "http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & q & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708"},

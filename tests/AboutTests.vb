@@ -13,6 +13,21 @@ Public Class AboutTests
     End Sub
 
     <Fact>
+    Public Sub About_myip_without_a_network_says_so()
+        Dim main = Start()
+        Dim working As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1/")
+        Try
+            Enter(main, "about:myip")
+            main.ToolStripButton3.PerformClick()
+        Finally
+            Net.WebRequest.DefaultWebProxy = working
+        End Try
+        Assert.Equal(2, Dialogs.Count)
+        Assert.Equal("about:myip", main.ToolStripComboBox1.Text)
+    End Sub
+
+    <Fact>
     Public Sub About_commands_open_their_windows()
         Dim main = Start()
         Enter(main, "about:dev")

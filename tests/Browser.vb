@@ -43,6 +43,8 @@ Public MustInherit Class Browser
     Protected ReadOnly Dialogs As New List(Of String)
     ''' <summary>What the user types into an input box before OK; Nothing cancels it.</summary>
     Protected Answer As String
+    ''' <summary>True presses a dialog's default button, as Enter does, rather than closing it.</summary>
+    Protected Accept As Boolean
     Private WithEvents closer As New Windows.Forms.Timer With {.Interval = 20, .Enabled = True}
 
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
@@ -53,6 +55,8 @@ Public MustInherit Class Browser
             If input IsNot Nothing AndAlso Answer IsNot Nothing Then
                 input.Text = Answer
                 modal.DialogResult = DialogResult.OK
+            ElseIf Accept AndAlso modal.AcceptButton IsNot Nothing Then
+                modal.AcceptButton.PerformClick()
             Else
                 modal.Close()
             End If
@@ -115,6 +119,11 @@ Public MustInherit Class Browser
     ''' <summary>Presses the keys down on the control, as the keyboard does.</summary>
     Protected Shared Sub Press(target As Control, keys As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyEventArgs(keys)})
+    End Sub
+
+    ''' <summary>Raises the browser's event as a real engine would, which the stand-in does not.</summary>
+    Protected Shared Sub Raise(browser As WebKitBrowser, name As String, args As EventArgs)
+        CType(GetType(WebKitBrowser).GetField(name & "Event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(browser), [Delegate]).DynamicInvoke(browser, args)
     End Sub
 
     ''' <summary>Clicks the control, as the mouse does.</summary>

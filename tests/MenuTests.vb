@@ -22,6 +22,9 @@ Public Class MenuTests
         Assert.Equal(Drawing.Color.Green, main.ToolStripComboBox1.ForeColor)
         main.AlleArtikelToolStripMenuItem.PerformClick()
         Assert.Equal("http://de.wikipedia.org/wiki/Spezial:Alle_Seiten", visited)
+        ' A plain page that only names the secure scheme gets no lock.
+        Visit(main, Site & Path.GetFileName(Page("plain.html", "Schlicht")) & "?from=https://x", "Schlicht")
+        Assert.False(main.SecureLock.Available)
     End Sub
 
     <Fact>
@@ -65,6 +68,49 @@ Public Class MenuTests
         main.RestoreTabToolStripMenuItem.PerformClick()
         Assert.Equal(2, main.TabControl1.TabCount)
         WaitFor(Function() main.TabControl1.SelectedTab.Text = "Eins")
+    End Sub
+
+    <Fact>
+    Public Sub Closing_the_newest_tab_keeps_the_toolbar_in_the_window()
+        Dim main = Start()
+        main.ToolStripSplitButton1.PerformButtonClick()
+        Dim newest = main.TabControl1.SelectedTab
+        main.TabLöschenToolStripMenuItem1.PerformClick()
+        Assert.True(newest.IsDisposed)
+        Assert.Same(main.TabControl1.SelectedTab, main.ToolStrip1.Parent)
+        Assert.Same(main.TabControl1.SelectedTab, main.border.Parent)
+        main.NewTabToolStripMenuItem.PerformClick()
+        main.CloseTabToolStripMenuItem.PerformClick()
+        Assert.Same(main.TabControl1.SelectedTab, main.ToolStrip1.Parent)
+    End Sub
+
+    <Fact>
+    Public Sub Switching_to_a_tab_on_a_named_host_shows_its_buttons_and_icon()
+        Dim main = Start()
+        Visit(main, Page("a.html", "Seite A"), "Seite A")
+        main.NewTabToolStripMenuItem.PerformClick()
+        Visit(main, "http://pages.example/" & Path.GetFileName(Page("named.html", "Benannt")), "Benannt")
+        main.TabControl1.SelectedIndex = 0
+        Assert.True(main.ToolStripButton1.Enabled)
+        ' The host has no icon: the back button still follows the tab.
+        main.TabControl1.SelectedIndex = 1
+        Assert.False(main.ToolStripButton1.Enabled)
+        ' With one, every switch gets it and gives its connection back.
+        Using icon As New Drawing.Bitmap(16, 16)
+            icon.Save(Path.Combine(Pages, "favicon.ico"), Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Try
+            For switch As Integer = 1 To 3
+                main.TabControl1.SelectedIndex = 0
+                main.ToolStripButton7.Image = Nothing
+                Dim started As Date = Date.Now
+                main.TabControl1.SelectedIndex = 1
+                Assert.InRange((Date.Now - started).TotalSeconds, 0, 10)
+                Assert.Equal(16, main.ToolStripButton7.Image.Width)
+            Next
+        Finally
+            File.Delete(Path.Combine(Pages, "favicon.ico"))
+        End Try
     End Sub
 
     <Fact>
@@ -141,15 +187,22 @@ Public Class MenuTests
 
     <Fact>
     Public Sub Incognito_window_keeps_no_history()
+        Settings.smartbox = False
         Dim main = Start()
         Dim history As Integer = Settings.VerlaufAgent.Count
+        Dim searches As String() = Settings.suchagent.Cast(Of String)().ToArray()
         Press(main, Keys.Control Or Keys.Shift Or Keys.N)
         Dim secret = Application.OpenForms.OfType(Of elnevio.Form1)().Single(Function(f) f.Incognito)
         WaitFor(Function() Not Tab(secret).IsBusy AndAlso Tab(secret).Url IsNot Nothing)
-        Visit(secret, Page("secret.html", "Geheim"), "Geheim")
-        Assert.Equal("Geheim - elnevio (Incognito)", secret.Text)
+        Enter(secret, Page("secret.html", "Geheim"))
+        WaitFor(Function() secret.Text = "Geheim - elnevio (Incognito)")
         Assert.DoesNotContain(New Uri(Path.Combine(Pages, "secret.html")).AbsoluteUri, secret.ToolStripComboBox1.Items.Cast(Of String)())
         Assert.Equal(history, Settings.VerlaufAgent.Count)
+        Assert.Equal(searches, Settings.suchagent.Cast(Of String)())
+        ' Without the smartbox the normal window keeps the entered address, not the search box's text.
+        main.ToolStripComboBox2.Text = "Suche"
+        Enter(main, Site & Path.GetFileName(Page("open.html", "Offen")))
+        Assert.Equal(searches.Append(Site & "open.html"), Settings.suchagent.Cast(Of String)())
     End Sub
 
     <Fact>

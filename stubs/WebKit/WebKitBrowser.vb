@@ -149,7 +149,7 @@ Namespace WebKit
                         Dim kind As String = client.ResponseHeaders("Content-Type")
                         If kind IsNot Nothing AndAlso Not kind.StartsWith("text/") Then
                             IsBusy = False
-                            If AllowDownloads Then RaiseEvent DownloadBegin(Me, New FileDownloadBeginEventArgs(Me))
+                            If AllowDownloads Then RaiseEvent DownloadBegin(Me, New FileDownloadBeginEventArgs(data))
                             Return
                         End If
                         body = System.Text.Encoding.UTF8.GetString(data)
@@ -230,9 +230,9 @@ Namespace WebKit
 
     Public Class FileDownloadBeginEventArgs
         Inherits EventArgs
-        ''' <summary>The window the download belongs to, as the owner of the save dialog.</summary>
-        Public ReadOnly Property Download As IWin32Window
-        Public Sub New(download As IWin32Window)
+        ''' <summary>The file's content as it was downloaded.</summary>
+        Public ReadOnly Property Download As Byte()
+        Public Sub New(download As Byte())
             Me.Download = download
         End Sub
     End Class
