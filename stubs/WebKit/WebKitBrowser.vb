@@ -1,7 +1,8 @@
 ' Stand-in for the OpenWebKitSharp browser engine (a renderer that no registry serves): it loads
 ' files, http:// and about: addresses as text, keeps a back/forward history and draws the page's
-' text. Pop-ups, new-window requests, plugins, dangerous sites, location requests and script
-' dialogs need a real engine: their events are declared and raised by nothing.
+' text; a reply that is not text is handed to DownloadBegin as a download. Pop-ups, new-window
+' requests, plugins, dangerous sites, location requests and script dialogs need a real engine:
+' their events are declared and raised by nothing.
 Imports System.Drawing
 Imports System.IO
 Imports System.Net
