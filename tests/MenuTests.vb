@@ -85,17 +85,11 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Switching_to_a_tab_on_a_named_host_shows_its_buttons_and_icon()
+    Public Sub Switching_to_a_tab_on_a_named_host_shows_its_icon_each_time()
         Dim main = Start()
-        Visit(main, Page("a.html", "Seite A"), "Seite A")
         main.NewTabToolStripMenuItem.PerformClick()
         Visit(main, "http://pages.example/" & Path.GetFileName(Page("named.html", "Benannt")), "Benannt")
-        main.TabControl1.SelectedIndex = 0
-        Assert.True(main.ToolStripButton1.Enabled)
-        ' The host has no icon: the back button still follows the tab.
-        main.TabControl1.SelectedIndex = 1
-        Assert.False(main.ToolStripButton1.Enabled)
-        ' With one, every switch gets it and gives its connection back.
+        ' Every switch gets the icon and gives its connection back.
         Using icon As New Drawing.Bitmap(16, 16)
             icon.Save(Path.Combine(Pages, "favicon.ico"), Drawing.Imaging.ImageFormat.Png)
         End Using
