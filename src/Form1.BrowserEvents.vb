@@ -58,11 +58,12 @@ Partial Public Class Form1
         End If
 
 
-        ' i is both the key and the index the next line selects, and the label is one higher; with
-        ' i = 2 the key is "2", the text is "Tab 3" and SelectTab(2) is called. That picks the new
-        ' page only while i equals the number of tabs that existed before this Add.
-        TabControl1.TabPages.Add(i, "Tab " & i + 1)
-        TabControl1.SelectTab(i)
+        ' tabCount is both the key and the index the next line selects, and the label is one
+        ' higher; with tabCount = 2 the key is "2", the text is "Tab 3" and SelectTab(2) is called.
+        ' That picks the new page only while tabCount equals the number of tabs that existed before
+        ' this Add.
+        TabControl1.TabPages.Add(tabCount, "Tab " & tabCount + 1)
+        TabControl1.SelectTab(tabCount)
         ' The browser must be the first control added to the empty page so it sits at
         ' Controls.Item(0); every CType(...Controls.Item(0), WebKitBrowser) in this class relies
         ' on that index.
@@ -71,7 +72,7 @@ Partial Public Class Form1
         ' new one rather than being copied.
         border.Parent = TabControl1.SelectedTab
         ToolStrip1.Parent = TabControl1.SelectedTab
-        i += 1
+        tabCount += 1
         TabEntfernenToolStripMenuItem.Enabled = True
         TabLöschenToolStripMenuItem.Enabled = True
         Dim url As String = e.Url

@@ -172,16 +172,16 @@ Partial Public Class Form1
         BrowserFrame1.Dock = DockStyle.Fill
         BrowserFrame1.ContextMenuStrip = ContextMenuStrip2
 
-        ' i is the index of the next tab. With i = 0, this adds page 0 titled "Tab 1", and i then
-        ' becomes 1.
-        TabControl1.TabPages.Add(i, "Tab " & i + 1)
-        TabControl1.SelectTab(i) 'Marks Tab as selected.
+        ' tabCount is the index of the next tab. With tabCount = 0, this adds page 0 titled "Tab 1",
+        ' and tabCount then becomes 1.
+        TabControl1.TabPages.Add(tabCount, "Tab " & tabCount + 1)
+        TabControl1.SelectTab(tabCount) 'Marks Tab as selected.
         ' The browser has to be added before border and ToolStrip1 are moved onto the page. That
         ' keeps it at Controls(0), which every handler here casts to WebKitBrowser.
         TabControl1.SelectedTab.Controls.Add(BrowserFrame1)
         border.Parent = TabControl1.SelectedTab
         ToolStrip1.Parent = TabControl1.SelectedTab
-        i = i + 1
+        tabCount = tabCount + 1
 
 
         'Hinzufügen der EventHandler
@@ -355,8 +355,8 @@ Partial Public Class Form1
             CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(URL)
         End If
 
-        ' i = 1 means this is the only tab, so both remove-tab items start disabled.
-        If i = 1 Then
+        ' tabCount = 1 means this is the only tab, so both remove-tab items start disabled.
+        If tabCount = 1 Then
             TabEntfernenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem.Enabled = False
         End If

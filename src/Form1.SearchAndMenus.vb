@@ -197,11 +197,11 @@ Partial Public Class Form1
         AddHandler browse.ProgressChanged, AddressOf Me.Loading 'Ladeanzeige
 
 
-        ' The key and the index are both i, so i must equal TabPages.Count before the add.
-        ' SelectTab(i) then picks the page just appended. Example: with two tabs, i is 2, the new
-        ' page gets key "2" and text "Tab 3", and index 2 is selected.
-        TabControl1.TabPages.Add(i, "Tab " & i + 1)
-        TabControl1.SelectTab(i)
+        ' The key and the index are both tabCount, so tabCount must equal TabPages.Count before the
+        ' add. SelectTab(tabCount) then picks the page just appended. Example: with two tabs,
+        ' tabCount is 2, the new page gets key "2" and text "Tab 3", and index 2 is selected.
+        TabControl1.TabPages.Add(tabCount, "Tab " & tabCount + 1)
+        TabControl1.SelectTab(tabCount)
 
         TabControl1.SelectedTab.Controls.Add(browse)
         ' The browser is added before border and ToolStrip1 are moved in, so it stays at
@@ -209,7 +209,7 @@ Partial Public Class Form1
         ' control has one parent, so both leave the previous tab.
         border.Parent = TabControl1.SelectedTab
         ToolStrip1.Parent = TabControl1.SelectedTab
-        i = i + 1
+        tabCount = tabCount + 1
         TabEntfernenToolStripMenuItem.Enabled = True
         TabLöschenToolStripMenuItem.Enabled = True
         ' These settings are read only when the tab is created. Tabs that are already open keep
@@ -273,7 +273,7 @@ Partial Public Class Form1
 
     Private Sub TabLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabLöschenToolStripMenuItem.Click, TabLöschenToolStripMenuItem1.Click
         'Tab löschen
-        If i = 1 Then
+        If tabCount = 1 Then
             TabEntfernenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem1.Enabled = False
@@ -284,8 +284,9 @@ Partial Public Class Form1
             TabWiederherstellenToolStripMenuItem.Enabled = True
 
             RemoveSelectedTab()
-            ' Keeps i equal to the tab count so the next SelectTab(i) finds the new page.
-            i = i - 1
+            ' Keeps tabCount equal to the number of tabs so the next SelectTab(tabCount) finds the
+            ' new page.
+            tabCount = tabCount - 1
         End If
     End Sub
 
@@ -335,10 +336,10 @@ Partial Public Class Form1
         AddHandler browse.ShowJavaScriptConfirmPanel, AddressOf WebBrowser_ShowJavaScriptConfirmPanel
         AddHandler browse.ProgressChanged, AddressOf Loading 'Ladeanzeige
 
-        TabControl1.TabPages.Add(i, "Tab " & i + 1)
-        TabControl1.SelectTab(i)
+        TabControl1.TabPages.Add(tabCount, "Tab " & tabCount + 1)
+        TabControl1.SelectTab(tabCount)
         TabControl1.SelectedTab.Controls.Add(browse)
-        i = i + 1
+        tabCount = tabCount + 1
 
         If My.Settings.cookie = True Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).AllowCookies = True

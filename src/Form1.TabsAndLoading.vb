@@ -73,10 +73,11 @@ Partial Public Class Form1
         b.Name = "b1"
         b.Dock = DockStyle.Fill
         b.ContextMenuStrip = ContextMenuStrip2
-        TabControl1.TabPages.Add(CStr(i), "Tab " & (i + 1))
-        ' SelectTab(i) finds the new page only while i equals the page count before the Add, so i
-        ' must go up by one for each added page and down by one for each removed page.
-        TabControl1.SelectTab(i)
+        TabControl1.TabPages.Add(CStr(tabCount), "Tab " & (tabCount + 1))
+        ' SelectTab(tabCount) finds the new page only while tabCount equals the page count before
+        ' the Add, so tabCount must go up by one for each added page and down by one for each
+        ' removed page.
+        TabControl1.SelectTab(tabCount)
         ' Every DirectCast(SelectedTab.Controls(0), WebKitBrowser) in this form depends on the
         ' browser being the first control added to the page, so it must stay ahead of the border
         ' and ToolStrip1 reparenting below.
@@ -86,7 +87,7 @@ Partial Public Class Form1
         ' previously selected tab into the new one.
         border.Parent = TabControl1.SelectedTab
         ToolStrip1.Parent = TabControl1.SelectedTab
-        i = i + 1
+        tabCount = tabCount + 1
         TabEntfernenToolStripMenuItem.Enabled = True
         TabLöschenToolStripMenuItem.Enabled = True
         AddHandler b.DownloadBegin, AddressOf DownloadBegin
@@ -415,7 +416,7 @@ Partial Public Class Form1
     ''' can be reopened.
     ''' </summary>
     Private Sub TabEntfernenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabEntfernenToolStripMenuItem.Click, CloseTabToolStripMenuItem.Click
-        If i = 1 Then
+        If tabCount = 1 Then
             TabEntfernenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem.Enabled = False
             TabLöschenToolStripMenuItem1.Enabled = False
@@ -424,9 +425,9 @@ Partial Public Class Form1
                 If TabControl1.SelectedTab.Text = "Neuer Tab" Then
 
                     ' Exit Sub skips the shared removal at the end, so each path removes exactly
-                    ' one page and decrements i once.
+                    ' one page and decrements tabCount once.
                     RemoveSelectedTab()
-                    i = i - 1
+                    tabCount = tabCount - 1
                     Exit Sub
                 Else
                     ' Only one closed address is kept; each close overwrites the previous one.
@@ -437,7 +438,7 @@ Partial Public Class Form1
                 If TabControl1.SelectedTab.Text = "New Tab" Then
 
                     RemoveSelectedTab()
-                    i = i - 1
+                    tabCount = tabCount - 1
                     Exit Sub
                 Else
                     lasttab = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri
@@ -446,7 +447,7 @@ Partial Public Class Form1
             End If
 
             RemoveSelectedTab()
-            i = i - 1
+            tabCount = tabCount - 1
         End If
 
     End Sub

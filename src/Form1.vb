@@ -9,7 +9,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
-    Private i As Integer = 0
+    Private tabCount As Integer = 0
     Private inNewWindow As Boolean = False
     Private Eggtimer As Boolean = False
     Private ready As Boolean = False
