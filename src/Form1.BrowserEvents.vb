@@ -135,9 +135,9 @@ Partial Public Class Form1
                     NotiPlace1.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                ' SS1 to SS6 record the kind of notice held in each slot: "popup", "pluginerror"
-                ' or "siteblocked".
-                SS1 = "popup"
+                ' SlotKind1 to SlotKind6 record the kind of notice held in each slot: "popup",
+                ' "pluginerror" or "siteblocked".
+                SlotKind1 = "popup"
                 ToolStripButton8.Text = "1"
                 SlotUsed1 = True
             ElseIf SlotUsed1 = True And SlotUsed2 = False And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -147,7 +147,7 @@ Partial Public Class Form1
                     NotiPlace2.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                SS2 = "popup"
+                SlotKind2 = "popup"
                 ToolStripButton8.Text = "2"
                 SlotUsed2 = True
             ElseIf SlotUsed2 = True And SlotUsed1 = True And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -157,7 +157,7 @@ Partial Public Class Form1
                     NotiPlace3.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                SS3 = "popup"
+                SlotKind3 = "popup"
                 ToolStripButton8.Text = "3"
                 SlotUsed3 = True
             ElseIf SlotUsed3 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed4 = False And SlotUsed5 = False Then
@@ -167,7 +167,7 @@ Partial Public Class Form1
                     NotiPlace4.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                SS4 = "popup"
+                SlotKind4 = "popup"
                 ToolStripButton8.Text = "4"
                 SlotUsed4 = True
             ElseIf SlotUsed4 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed5 = False Then
@@ -177,7 +177,7 @@ Partial Public Class Form1
                     NotiPlace5.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                SS5 = "popup"
+                SlotKind5 = "popup"
                 ToolStripButton8.Text = "5"
                 SlotUsed5 = True
             ElseIf SlotUsed5 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed4 = True And SlotUsed5 = True Then
@@ -187,7 +187,7 @@ Partial Public Class Form1
                     NotiPlace6.Image = My.Resources.PopupEng
                 End If
                 ToolStripButton8.Image = My.Resources.newnot
-                SS6 = "popup"
+                SlotKind6 = "popup"
                 ToolStripButton8.Text = "6"
             End If
             ' The sound depends only on AudioChecker and plays even when no slot was filled.
@@ -223,7 +223,7 @@ Partial Public Class Form1
                 NotiPlace1.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS1 = "pluginerror"
+            SlotKind1 = "pluginerror"
             ToolStripButton8.Text = "1"
             SlotUsed1 = True
         ElseIf SlotUsed1 = True And SlotUsed2 = False And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -233,7 +233,7 @@ Partial Public Class Form1
                 NotiPlace2.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS2 = "pluginerror"
+            SlotKind2 = "pluginerror"
             ToolStripButton8.Text = "2"
             SlotUsed2 = True
         ElseIf SlotUsed2 = True And SlotUsed1 = True And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -243,7 +243,7 @@ Partial Public Class Form1
                 NotiPlace3.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS3 = "pluginerror"
+            SlotKind3 = "pluginerror"
             ToolStripButton8.Text = "3"
             SlotUsed3 = True
         ElseIf SlotUsed3 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed4 = False And SlotUsed5 = False Then
@@ -253,7 +253,7 @@ Partial Public Class Form1
                 NotiPlace4.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS4 = "pluginerror"
+            SlotKind4 = "pluginerror"
             ToolStripButton8.Text = "4"
             SlotUsed4 = True
         ElseIf SlotUsed4 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed5 = False Then
@@ -263,7 +263,7 @@ Partial Public Class Form1
                 NotiPlace5.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS5 = "pluginerror"
+            SlotKind5 = "pluginerror"
             ToolStripButton8.Text = "5"
             SlotUsed5 = True
         ElseIf SlotUsed5 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed4 = True And SlotUsed5 = True Then
@@ -273,7 +273,7 @@ Partial Public Class Form1
                 NotiPlace6.Image = My.Resources.PluginErrorEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS6 = "pluginerror"
+            SlotKind6 = "pluginerror"
             ToolStripButton8.Text = "6"
         End If
         If Not My.Settings.AudioChecker = False Then
@@ -295,7 +295,7 @@ Partial Public Class Form1
                 NotiPlace1.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS1 = "siteblocked"
+            SlotKind1 = "siteblocked"
             ToolStripButton8.Text = "1"
             SlotUsed1 = True
         ElseIf SlotUsed1 = True And SlotUsed2 = False And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -305,7 +305,7 @@ Partial Public Class Form1
                 NotiPlace2.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS2 = "siteblocked"
+            SlotKind2 = "siteblocked"
             ToolStripButton8.Text = "2"
             SlotUsed2 = True
         ElseIf SlotUsed2 = True And SlotUsed1 = True And SlotUsed3 = False And SlotUsed4 = False And SlotUsed5 = False Then
@@ -315,7 +315,7 @@ Partial Public Class Form1
                 NotiPlace3.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS3 = "siteblocked"
+            SlotKind3 = "siteblocked"
             ToolStripButton8.Text = "3"
             SlotUsed3 = True
         ElseIf SlotUsed3 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed4 = False And SlotUsed5 = False Then
@@ -325,7 +325,7 @@ Partial Public Class Form1
                 NotiPlace4.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS4 = "siteblocked"
+            SlotKind4 = "siteblocked"
             ToolStripButton8.Text = "4"
             SlotUsed4 = True
         ElseIf SlotUsed4 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed5 = False Then
@@ -335,7 +335,7 @@ Partial Public Class Form1
                 NotiPlace5.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS5 = "siteblocked"
+            SlotKind5 = "siteblocked"
             ToolStripButton8.Text = "5"
             SlotUsed5 = True
         ElseIf SlotUsed5 = True And SlotUsed1 = True And SlotUsed2 = True And SlotUsed3 = True And SlotUsed4 = True And SlotUsed5 = True Then
@@ -345,7 +345,7 @@ Partial Public Class Form1
                 NotiPlace6.Image = My.Resources.SiteblockedEng
             End If
             ToolStripButton8.Image = My.Resources.newnot
-            SS6 = "siteblocked"
+            SlotKind6 = "siteblocked"
             ToolStripButton8.Text = "6"
         End If
         If Not My.Settings.AudioChecker = False Then

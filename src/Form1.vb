@@ -26,12 +26,12 @@ Partial Class Form1
     Private SlotUsed3 As Boolean = False
     Private SlotUsed4 As Boolean = False
     Private SlotUsed5 As Boolean = False
-    Private SS1 As String = ""
-    Private SS2 As String = ""
-    Private SS3 As String = ""
-    Private SS4 As String = ""
-    Private SS5 As String = ""
-    Private SS6 As String = ""
+    Private SlotKind1 As String = ""
+    Private SlotKind2 As String = ""
+    Private SlotKind3 As String = ""
+    Private SlotKind4 As String = ""
+    Private SlotKind5 As String = ""
+    Private SlotKind6 As String = ""
     Private lasttab As String = "about:blank"
     Public Incognito As Boolean = False
     Private WC As New System.Net.WebClient()
@@ -106,32 +106,32 @@ Partial Class Form1
         Dim picture As Image = If(My.Settings.IsEnglish, English, German)
         If SlotUsed1 = False Then
             NotiPlace1.Image = picture
-            SS1 = kind
+            SlotKind1 = kind
             ToolStripButton8.Text = "1"
             SlotUsed1 = True
         ElseIf SlotUsed2 = False Then
             NotiPlace2.Image = picture
-            SS2 = kind
+            SlotKind2 = kind
             ToolStripButton8.Text = "2"
             SlotUsed2 = True
         ElseIf SlotUsed3 = False Then
             NotiPlace3.Image = picture
-            SS3 = kind
+            SlotKind3 = kind
             ToolStripButton8.Text = "3"
             SlotUsed3 = True
         ElseIf SlotUsed4 = False Then
             NotiPlace4.Image = picture
-            SS4 = kind
+            SlotKind4 = kind
             ToolStripButton8.Text = "4"
             SlotUsed4 = True
         ElseIf SlotUsed5 = False Then
             NotiPlace5.Image = picture
-            SS5 = kind
+            SlotKind5 = kind
             ToolStripButton8.Text = "5"
             SlotUsed5 = True
         Else
             NotiPlace6.Image = picture
-            SS6 = kind
+            SlotKind6 = kind
             ToolStripButton8.Text = "6"
         End If
         ToolStripButton8.Image = My.Resources.newnot
@@ -347,7 +347,7 @@ Partial Class Form1
     ''' nothing to open and closes the panel.
     ''' </summary>
     Private Sub NotiPlace1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotiPlace1.Click, NotiPlace2.Click, NotiPlace3.Click
-        Dim kind As String = If(sender Is NotiPlace1, SS1, If(sender Is NotiPlace2, SS2, SS3))
+        Dim kind As String = If(sender Is NotiPlace1, SlotKind1, If(sender Is NotiPlace2, SlotKind2, SlotKind3))
         If kind = "update" Then
             Form29.Show()
         Else
