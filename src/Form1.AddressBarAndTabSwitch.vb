@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' Acts only on Enter. Exact "about:" commands are checked before the smartbox rules, so typing
     ''' one never searches or navigates. Every branch ends by setting e.Handled.
     ''' </summary>
-    Private Sub ToolStripComboBox1__KeyPress(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ToolStripComboBox1.KeyDown
+    Private Sub ToolStripComboBox1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ToolStripComboBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
             If ToolStripComboBox1.Text = "about:brivirio" Then
                 ToolStripComboBox1.Text = "© 2012 brivirio. Viel Spaß!;-)"

@@ -103,7 +103,7 @@ Partial Public Class Form1
     ''' rewritten in the box itself. The outputs contain none of the replaced characters, so
     ''' pressing Enter again changes nothing further.
     ''' </summary>
-    Private Sub ToolStripComboBox2__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripComboBox2.KeyPress
+    Private Sub ToolStripComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripComboBox2.KeyPress
         If Asc(e.KeyChar) = 13 Then
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace(" ", "+")
 

@@ -390,7 +390,7 @@ Partial Public Class Form1
             StatusStrip1.Visible = False
         End If
         url = New Uri(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri)
-        DoWork()
+        ShowFavicon()
     End Sub
     ''' <summary>
     ''' InStr returns 0 when the text is absent, so addresses containing youtube.com or youtube.de

@@ -88,7 +88,7 @@ Partial Class Form1
     ''' <summary>
     ''' Shows the favicon of the page just loaded. Without one, the tab picture stays as it is.
     ''' </summary>
-    Private Sub DoWork()
+    Private Sub ShowFavicon()
         Dim favicon As Image = GetFavicon(url)
         If favicon IsNot Nothing Then
             ToolStripButton7.Image = favicon
