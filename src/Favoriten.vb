@@ -155,7 +155,7 @@ Public Class Favoriten
         ' German is the designer default, so only the English texts are set here.
         If My.Settings.IsEnglish = True Then
             Label2.Text = "Speed dial"
-            Label3.Text = "Tip:" & Chr(13) & Chr(10) & "You can also use shortcuts like" & Chr(13) & Chr(10) & "Ctrl+1 or Ctrl+2 while you browse."
+            Label3.Text = "Tip:" & vbCrLf & "You can also use shortcuts like" & vbCrLf & "Ctrl+1 or Ctrl+2 while you browse."
             Button1.Text = "OK"
         End If
         ' Stored addresses replace the empty designer labels, so a slot left unset shows as blank.

@@ -98,54 +98,54 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Enter is character 13. This path does the same rewriting and engine choice as the search
-    ''' button's non-smartbox branch, but it ignores smartbox and never records history. The text is
+    ''' Acts on Enter. This path does the same rewriting and engine choice as the search button's
+    ''' non-smartbox branch, but it ignores smartbox and never records history. The text is
     ''' rewritten in the box itself. The outputs contain none of the replaced characters, so
     ''' pressing Enter again changes nothing further.
     ''' </summary>
     Private Sub ToolStripComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripComboBox2.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace(" ", "+")
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ä", "ae")
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ü", "ue")
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ö", "oe")
 
         End If
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             ToolStripComboBox2.Text = ToolStripComboBox2.Text.Replace("ß", "ss")
 
         End If
         ' The URL gets the query encoded, each "+" standing for a space.
         Dim query As String = WebUtility.UrlEncode(ToolStripComboBox2.Text.Replace("+", " "))
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Google" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "Google" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.google.de/#sclient=elnevio&q=" & query)
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Yahoo" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "Yahoo" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.search.yahoo.com/search;_ylt=AgSqKdfx2ktMFblyWpd_S3cqrK5_;_ylc=X1MDMjE0MjE1Mzc3MARfcgMyBGZyA3lmcC10LTcwOARuX2dwcwMxMARvcmlnaW4DZGUueWFob28uY29tBHF1ZXJ5A3Rlc3QEc2FvAzE-?vc=&p=" & query & "&toggle=1&cop=mss&ei=UTF-8" & "&fr=yfp-t-708")
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Bing" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "Bing" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.bing.com/search?q=" & query & "&go=&qs=n&sk=&sc=8-8&form=QBLH&filt=all")
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Wikipedia" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "Wikipedia" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://de.wikipedia.org/w/index.php?title=Spezial%3ASuche&search=" & query & "&fulltext=1")
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "DuckDuckGo" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "DuckDuckGo" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://duckduckgo.com/?q=" & query)
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "YouTube" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "YouTube" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.youtube.com/results?search_query=" & query)
         End If
-        If Asc(e.KeyChar) = 13 And My.Settings.searchengine = "Amazon" Then
+        If Asc(e.KeyChar) = Keys.Enter And My.Settings.searchengine = "Amazon" Then
             CType(Me.TabControl1.SelectedTab.Controls(0), WebKitBrowser).Navigate("http://www.amazon.com/s/field-keywords=" & query)
         End If
     End Sub

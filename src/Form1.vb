@@ -368,7 +368,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             PictureBox27_Click(sender, e)
             e.Handled = True
         End If
@@ -400,7 +400,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             PictureBox14_Click(sender, e)
             e.Handled = True
         End If
@@ -412,9 +412,9 @@ Partial Class Form1
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
         Dim found As Boolean = CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).DocumentText.Contains(TextBox3.Text)
         If My.Settings.IsEnglish = True Then
-            Label35.Text = Chr(34) & TextBox3.Text & Chr(34) & If(found, " was found on the page.", " was not found on the page.")
+            Label35.Text = ControlChars.Quote & TextBox3.Text & ControlChars.Quote & If(found, " was found on the page.", " was not found on the page.")
         Else
-            Label35.Text = Chr(34) & TextBox3.Text & Chr(34) & If(found, " wurde auf der Seite gefunden.", " wurde nicht auf der Seite gefunden.")
+            Label35.Text = ControlChars.Quote & TextBox3.Text & ControlChars.Quote & If(found, " wurde auf der Seite gefunden.", " wurde nicht auf der Seite gefunden.")
         End If
         Label35.Visible = True
     End Sub
@@ -450,7 +450,7 @@ Partial Class Form1
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         counter += 1
-        Label47.Text = counter * 10
+        Label47.Text = counter * Timer4.Interval
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
@@ -461,7 +461,7 @@ Partial Class Form1
     ''' Escape stops the selected tab's load, as ToolStripButton4 does while it is busy.
     ''' </summary>
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If Asc(e.KeyChar) = 27 AndAlso CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).IsBusy = True Then
+        If Asc(e.KeyChar) = Keys.Escape AndAlso CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).IsBusy = True Then
             ToolStripButton4_Click(sender, e)
         End If
     End Sub
