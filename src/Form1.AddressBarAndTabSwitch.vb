@@ -325,31 +325,27 @@ Partial Public Class Form1
                 End Try
             End If
 
-            Dim nurc As String
+            Dim incognitoSuffix As String
             If Incognito = True Then
-                nurc = " (Incognito)"
+                incognitoSuffix = " (Incognito)"
             Else
-                nurc = ""
+                incognitoSuffix = ""
             End If
 
             ' The window caption uses the full title, even when the tab text was shortened.
-            Me.Text = title & " - elnevio" & nurc
+            Me.Text = title & " - elnevio" & incognitoSuffix
 
-            Dim IsItUrleinsNow As String
-            IsItUrleinsNow = DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Url.ToString()
-            ToolStripComboBox1.Text = IsItUrleinsNow
+            ToolStripComboBox1.Text = DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Url.ToString()
 
-            Dim HostNameRaus As New Uri(DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Url.AbsoluteUri)
+            Dim pageAddress As Uri = DirectCast(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Url
 
-            If HostNameRaus.HostNameType = UriHostNameType.Dns Then
+            If pageAddress.HostNameType = UriHostNameType.Dns Then
                 Try
-                    Dim favURL As String = "http://" & HostNameRaus.Host & "/favicon.ico"
+                    Dim favURL As String = "http://" & pageAddress.Host & "/favicon.ico"
                     Dim request As WebRequest = WebRequest.Create(favURL)
                     ' The response is closed at End Using, so the picture is copied out of its stream.
                     Using response As HttpWebResponse = request.GetResponse()
-                        Dim responseStream As IO.Stream = response.GetResponseStream()
-                        Dim myFavicon As Image = New Bitmap(Image.FromStream(responseStream))
-                        ToolStripButton7.Image = myFavicon
+                        ToolStripButton7.Image = New Bitmap(Image.FromStream(response.GetResponseStream()))
                     End Using
                 Catch ex As Exception
                 End Try

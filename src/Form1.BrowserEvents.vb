@@ -75,9 +75,8 @@ Partial Public Class Form1
         tabCount += 1
         TabEntfernenToolStripMenuItem.Enabled = True
         TabLöschenToolStripMenuItem.Enabled = True
-        Dim url As String = e.Url
         ' SelectedTab is now the new page, so this navigates the browser created above.
-        CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Navigate(url)
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebKitBrowser).Navigate(e.Url)
         AddHandler browse.DocumentCompleted, AddressOf Me.browse_done
         AddHandler browse.DownloadBegin, AddressOf Me.DownloadBegin
         AddHandler browse.Error, AddressOf Me.NavigateError

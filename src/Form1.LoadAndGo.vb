@@ -348,11 +348,9 @@ Partial Public Class Form1
 
         'Argumentencheck
         If My.Application.CommandLineArgs.Count > 0 Then
-            Dim URL As String
             ' The first argument is the address. My.Application has split the command line, so
             ' the program path may stand quoted (Windows) or unquoted (Mono) before it.
-            URL = My.Application.CommandLineArgs(0)
-            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(URL)
+            CType(TabControl1.SelectedTab.Controls(0), WebKit.WebKitBrowser).Navigate(My.Application.CommandLineArgs(0))
         End If
 
         ' tabCount = 1 means this is the only tab, so both remove-tab items start disabled.
@@ -407,18 +405,13 @@ Partial Public Class Form1
         ' The picture is stored as the text "1" to "5". Any other value leaves the designer image.
         If My.Settings.userpicture = "1" Then
             USERToolStripMenuItem.Image = My.Resources.green
-            USERToolStripMenuItem.Image = My.Resources.green
         ElseIf My.Settings.userpicture = "2" Then
-            USERToolStripMenuItem.Image = My.Resources.blue
             USERToolStripMenuItem.Image = My.Resources.blue
         ElseIf My.Settings.userpicture = "3" Then
             USERToolStripMenuItem.Image = My.Resources.pink
-            USERToolStripMenuItem.Image = My.Resources.pink
         ElseIf My.Settings.userpicture = "4" Then
             USERToolStripMenuItem.Image = My.Resources.orange
-            USERToolStripMenuItem.Image = My.Resources.orange
         ElseIf My.Settings.userpicture = "5" Then
-            USERToolStripMenuItem.Image = My.Resources.grey
             USERToolStripMenuItem.Image = My.Resources.grey
         End If
 

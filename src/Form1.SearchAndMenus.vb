@@ -280,7 +280,7 @@ Partial Public Class Form1
         Else
             ' The selected tab's address is kept before removal so the restore item can reopen it.
             ' Only the most recently closed tab is kept.
-            lasttab = (CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebKit.WebKitBrowser).Url.AbsoluteUri)
+            lasttab = CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebKit.WebKitBrowser).Url.AbsoluteUri
             TabWiederherstellenToolStripMenuItem.Enabled = True
 
             RemoveSelectedTab()
@@ -571,19 +571,16 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Function GetFavicon(ByVal URl As System.Uri) As Image
+    Public Function GetFavicon(ByVal address As System.Uri) As Image
         Try
             Dim URLName As String
             Dim IconData As Image
             ' The icon is asked for at the root of the argument's host.
-            Dim URlHost As String = URl.Authority
-
-            URLName = URl.Scheme & "://" & URlHost
+            URLName = address.Scheme & "://" & address.Authority
             Dim MyHttp As WebRequest = HttpWebRequest.Create(URLName & "/favicon.ico")
             ' The response is closed at End Using, so the picture is copied out of its stream.
             Using MyHttpResponse As WebResponse = MyHttp.GetResponse
-                Dim MyStream As New StreamReader(MyHttpResponse.GetResponseStream)
-                IconData = New Bitmap(Image.FromStream(MyStream.BaseStream))
+                IconData = New Bitmap(Image.FromStream(MyHttpResponse.GetResponseStream))
             End Using
             Return IconData
 
