@@ -172,7 +172,7 @@ Partial Public Class Form1
         If Eggtimer Then
             Timer4.Stop()
         End If
-        Dim newtab As String
+        Dim title As String
         ' If reading the address throws, the address box keeps its previous text and the handler
         ' continues.
         Try
@@ -327,7 +327,7 @@ Partial Public Class Form1
                 End If
             End If
         End If
-        newtab = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).DocumentTitle
+        title = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).DocumentTitle
         ' An address already in the combo box only updates the text. A new address is kept out of
         ' the combo box and out of the history in incognito mode, and is added to both otherwise.
         ' PrivateBrowsing is set only on this new-address path.
@@ -336,19 +336,18 @@ Partial Public Class Form1
         ElseIf Incognito = True Then
             DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).PrivateBrowsing = True
             ToolStripComboBox1.Text = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri
-            If newtab.Length <= 20 Then
-                TabControl1.SelectedTab.Text = newtab
+            If title.Length <= 20 Then
+                TabControl1.SelectedTab.Text = title
             Else
-                If newtab.Length >= 20 Then
+                If title.Length >= 20 Then
                     Try
                         ' In this branch the tab ends with the full title in both outcomes,
-                        ' because the line after the appended "..." and the catch both assign
-                        ' newtab.
+                        ' because the line after the appended "..." and the catch both assign it.
                         TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text.Substring(0, 30)
                         TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text + "..."
-                        TabControl1.SelectedTab.Text = newtab
+                        TabControl1.SelectedTab.Text = title
                     Catch ex As Exception
-                        TabControl1.SelectedTab.Text = newtab
+                        TabControl1.SelectedTab.Text = title
                     End Try
 
                 End If
@@ -357,10 +356,10 @@ Partial Public Class Form1
             DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).PrivateBrowsing = False
             ToolStripComboBox1.Text = DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri
             Try
-                If newtab.Length <= 20 Then
-                    TabControl1.SelectedTab.Text = newtab
+                If title.Length <= 20 Then
+                    TabControl1.SelectedTab.Text = title
                 Else
-                    If newtab.Length >= 20 Then
+                    If title.Length >= 20 Then
                         Try
                             ' The substring is taken from the tab text set to the title above. For
                             ' a 40-character title the tab shows the first 30 characters plus
@@ -370,13 +369,13 @@ Partial Public Class Form1
                             TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text.Substring(0, 30)
                             TabControl1.SelectedTab.Text = TabControl1.SelectedTab.Text + "..."
                         Catch ex As Exception
-                            TabControl1.SelectedTab.Text = newtab
+                            TabControl1.SelectedTab.Text = title
                         End Try
 
                     End If
                 End If
             Catch ex As Exception
-                TabControl1.SelectedTab.Text = newtab
+                TabControl1.SelectedTab.Text = title
             End Try
             ToolStripComboBox1.Items.Add(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri)
             My.Settings.VerlaufAgent.Add(DirectCast(TabControl1.SelectedTab.Controls(0), WebKitBrowser).Url.AbsoluteUri)
